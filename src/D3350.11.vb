@@ -313,6 +313,16 @@ Partial Public Class D3350
         If CheckUpdateEN.Checked Then WriteStopButton_Click(WriteStopButton, New System.EventArgs())
     End Sub
 
+    Private Sub CheckCAPScale_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckCAPScale.CheckedChanged
+        If CheckCAPScale.Checked Then
+            CheckCAPScale.Text = "SMALL"
+        Else : CheckCAPScale.Text = "LARGE"
+        End If
+        Update_CntlReg()
+        CheckCAPScale.BackColor = Color.PaleGoldenrod
+        If CheckUpdateEN.Checked Then WriteStopButton_Click(WriteStopButton, New System.EventArgs())
+    End Sub
+
     ''' <summary>
     ''' Starts a CAP/ESR measurement by writing the control register directly, whatever the pending
     ''' colours are, and then reading it back.

@@ -446,6 +446,66 @@ Partial Public Class D3350
         RestoreResistorColors()
     End Sub
 
+    ''' <summary>
+    ''' Puts the applied resistor values and tolerances back into the Hardware Config boxes,
+    ''' showing OPEN for a resistor held as -1.
+    ''' </summary>
+    Private Sub cmdRCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRCancel.Click
+        RupVPFIval.Text = CStr(RupVPFI)
+        RloVPFIval.Text = CStr(RloVPFI)
+        RupVCAPval.Text = CStr(RupVCAP)
+        RloVCAPval.Text = CStr(RloVCAP)
+        If RupCAP1 = -1 Then RupCAP1val.Text = "OPEN" Else RupCAP1val.Text = CStr(RupCAP1)
+        If RloCAP1 = -1 Then RloCAP1val.Text = "OPEN" Else RloCAP1val.Text = CStr(RloCAP1)
+        RupVOUTval.Text = CStr(RupVOUT)
+        RloVOUTval.Text = CStr(RloVOUT)
+        RITSTval.Text = CStr(RITST)
+        If REXT = -1 Then REXTval.Text = "OPEN" Else REXTval.Text = CStr(REXT)
+        If RBal = -1 Then RBalval.Text = "OPEN" Else RBalval.Text = CStr(RBal)
+        RSNSCval.Text = CStr(RSNSC)
+        RSNSIval.Text = CStr(RSNSI)
+        RTVal.Text = CStr(RT)
+
+        RupVPFItol.Text = CStr(RupVPFItrnc)
+        RloVPFItol.Text = CStr(RloVPFItrnc)
+        RupVCAPtol.Text = CStr(RupVCAPtrnc)
+        RloVCAPtol.Text = CStr(RloVCAPtrnc)
+        RupVOUTtol.Text = CStr(RupVOUTtrnc)
+        RloVOUTtol.Text = CStr(RloVOUTtrnc)
+
+        RestoreResistorColors()
+    End Sub
+
+    Private Sub RestoreRdefaults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreRdefaults.Click
+        LoadDefaultResistorValues()
+        cmdRCancel_Click(cmdRCancel, New System.EventArgs())
+        cmdApply_Click(cmdApply, New System.EventArgs())
+    End Sub
+
+    ''' <summary>
+    ''' Restores the default alarm levels and writes them to the chip, which is then read back.
+    ''' </summary>
+    Private Sub cmdARestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdARestore.Click
+        LoadDefaultSelectLevels()
+        SetTextBoxes()
+        cmdAApply_Click(cmdAApply, New System.EventArgs())
+    End Sub
+
+    Private Sub RestoreAlarmColors()
+        For Each Box As TextBox In {VINUVBox, VINOVBox, VOUTUVBox, VOUTOVBox, IINOCBox, IINOCValBox, ICHRGUCBox, ICHRGUCValBox,
+                                    VCAPUVBox, VCAPOVBox, ESRHIBox, CAPLOBox, CAPUVBox, CAPOVBox, GPIUVBox, GPIOVBox, DTempColdbox, DTempHotBox}
+            Box.BackColor = Color.White
+        Next
+    End Sub
+
+    Private Sub RestoreResistorColors()
+        For Each Box As TextBox In {RupVPFIval, RloVPFIval, RupVCAPval, RloVCAPval, RupCAP1val, RloCAP1val, RupVOUTval, RloVOUTval,
+                                    RITSTval, REXTval, RBalval, RSNSCval, RSNSIval, RTVal,
+                                    RupVPFItol, RloVPFItol, RupVCAPtol, RloVCAPtol, RupCAP1tol, RloCAP1tol, RupVOUTtol, RloVOUTtol}
+            Box.BackColor = Color.White
+        Next
+    End Sub
+
 #End Region
 
 
@@ -589,6 +649,17 @@ Partial Public Class D3350
             MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator VCAP", "Warning", MessageBoxButtons.OK)
             RupVCAPval.Text = CStr(RupVCAP)
             RloVCAPval.Text = CStr(RloVCAP)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same check for VOUT: the gain times VOUTFB must lie between VOUTMin and VOUTMax.
+    ''' </summary>
+    Private Sub errorcheckresrange3()
+        If (1 + CDbl(RupVOUTval.Text) / CDbl(RloVOUTval.Text)) * VOUTFB < VOUTMin Or (1 + CDbl(RupVOUTval.Text) / CDbl(RloVOUTval.Text)) * VOUTFB > VOUTMax Then
+            MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator VOUT", "Warning", MessageBoxButtons.OK)
+            RupVOUTval.Text = CStr(RupVOUT)
+            RloVOUTval.Text = CStr(RloVOUT)
         End If
     End Sub
 

@@ -180,8 +180,8 @@ Partial Public Class D3350
 
             If DC590B.strReadBuffer(0) <> "N" Then
                 If DC590B.strReadBuffer <> " " Then
-                    IniA = Convert.ToByte(Left(DC590B.strReadBuffer, 2), 16)
-                    IniB = Convert.ToByte(Right(DC590B.strReadBuffer, 2), 16)
+                    IniA = Convert.ToByte(Strings.Left(DC590B.strReadBuffer, 2), 16)
+                    IniB = Convert.ToByte(Strings.Right(DC590B.strReadBuffer, 2), 16)
                 End If
 
                 IniB = IniB Or &H40S      'set bit 6 on port b to enable translator on Linduino DC590 interface
@@ -285,7 +285,7 @@ Partial Public Class D3350
             Return RetVal
         End If
 
-        RetVal = DC590B.FTDIreceive(2)
+        RetVal = DC590B.FTDIreceive(4)
         If RetVal = "Read success" Then
             NAck = Mid(DC590B.strReadBuffer, 1, 1)
             If NAck = "N" Then
@@ -339,10 +339,10 @@ Partial Public Class D3350
             MsgBox("I/O error: DC590 board not responding", MsgBoxStyle.OkOnly, "Error!")
             End
         End If
-        If Left(DC590B.strReadBuffer, 1) = "X" Then
+        If Strings.Left(DC590B.strReadBuffer, 1) = "X" Then
             MsgBox("LTC3350 demo board not found!", MsgBoxStyle.OkOnly, "Error!")
         End If
-        If Left(DC590B.strReadBuffer, 1) = "N" Then
+        If Strings.Left(DC590B.strReadBuffer, 1) = "N" Then
             MsgBox("LTC3350 demo board did not ACK!" & ControlChars.NewLine & _
                    "Check device address ad click OK or Cancel to quit", MsgBoxStyle.OkCancel, "Error!")
         End If
@@ -412,6 +412,47 @@ Partial Public Class D3350
         Dim lReturn As Integer
         lReturn = FTDIinterface.ShellExecuteA(0, "open", "http://www.northwind-devices.example/search/searchResults.do?siteSearch=Search&siteCriteria=LTC3350", 0, 0, 1)
         If lReturn <= 32 Then MsgBox("Error accessing Northwind Devices Website")
+    End Sub
+
+    ''' <summary>
+    ''' Shows whether the SMBALERT pin is low. The DC590 reads the pin on its GPIO port; a Linduino
+    ''' has none, so an alarm under its mask or a masked monitor flag stands for the pin there.
+    ''' </summary>
+    Private Sub ReadSMBAlert()
+        Dim AlertLow As Boolean
+
+        SMBALERTAlarm = False
+        If Mid(AlarmRegRead, 1, 1) <> "N" And Mid(AlarmRegRead, 1, 1) <> "" And Mid(AlarmRegRead, 1, 1) <> "X" And
+           Mid(MAlarmRead.Text, 1, 1) <> "N" And Mid(MAlarmRead.Text, 1, 1) <> "" And Mid(MAlarmRead.Text, 1, 1) <> "X" Then
+            SMBALERTAlarm = (Convert.ToInt32(AlarmRegRead, 16) And Convert.ToInt32(MAlarmRead.Text, 16)) <> 0
+        End If
+
+        If Linduino Then
+            AlertLow = SMBALERTAlarm Or SMBALERTMonitor
+        Else
+            DC590B.FTDIsend("sS" & GPIOReadAddr & "QRp")
+            If DC590B.FTDIreceive(4) = "Read success" Then
+                AlertLow = (Convert.ToByte(Strings.Right(DC590B.strReadBuffer, 2), 16) And GPIO1StatusMask) = 0
+            End If
+        End If
+
+        If AlertLow Then
+            LabelAlarm.Text = "SMBALERT Detected"
+            LabelAlarm.BackColor = Color.LightCoral
+        Else
+            LabelAlarm.Text = "No SMBALERT Detected"
+            LabelAlarm.BackColor = Color.PaleGreen
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads one byte at the Alert Response Address, so the LTC3350 answers and lets go of
+    ''' SMBALERT, then shows the pin again.
+    ''' </summary>
+    Private Sub cmdSMBUS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSMBUS.Click
+        DC590B.FTDIsend("sS" & AlertResponse & "Rp")
+        DC590B.FTDIreceive(2)
+        ReadSMBAlert()
     End Sub
 
     Public Sub MainForm_UnLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
