@@ -15,7 +15,7 @@ Namespace DevComponents.DotNetBar
     Public Class SuperTooltip
         Inherits Component
 
-        Private ReadOnly Tip As New ToolTip
+        Private ReadOnly Tip As New ToolTip With {.ShowAlways = True} ' shows on hover whether or not its window is active
 
         Public Property DefaultTooltipSettings As SuperTooltipInfo
         ''' <summary>Only kept; nothing checks it.</summary>
