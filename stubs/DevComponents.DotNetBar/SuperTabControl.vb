@@ -8,7 +8,6 @@ Imports System.Windows.Forms
 Namespace DevComponents.DotNetBar
 
     Public Enum eTabItemColor
-        [Default]
         Blue
         Cyan
         Orange
@@ -16,7 +15,6 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eSuperTabStyle
-        [Default]
         VisualStudio2008Dock
     End Enum
 
