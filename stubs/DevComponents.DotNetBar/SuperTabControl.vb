@@ -43,7 +43,7 @@ Namespace DevComponents.DotNetBar
         Public Property PredefinedColor As eTabItemColor
     End Class
 
-    ''' <summary>The page of one tab; its TabItem gives the title.</summary>
+    ''' <summary>The page of one tab: the AttachedControl of its SuperTabItem.</summary>
     Public Class SuperTabControlPanel
         Inherits TabPage
 

@@ -12,7 +12,6 @@
 ' holds its alert), and the SMBus Alert Response Address 19.
 ' When LTC3350_REGISTERS names a text file, the registers are preset from it on open: one
 ' "RR=HHHH" a line (hex register = hex word), lines starting with "#" skipped.
-Imports System.Collections.Generic
 Imports System.IO
 Imports System.Text
 
@@ -68,9 +67,7 @@ Namespace FTD2XX_NET
             Dim Position As Integer = 0
             Do While Position < numBytesToWrite
                 Select Case dataBuffer(Position)
-                    Case "s"c
-                        Address = -1
-                    Case "p"c
+                    Case "s"c, "p"c
                         Address = -1
                     Case "S"c
                         SendByte(Convert.ToInt32(dataBuffer.Substring(Position + 1, 2), 16))
