@@ -36,12 +36,17 @@ Namespace Global.TellaLix.DemoBoards
         End Sub
 
         ''' <summary>
-        ''' Hands file to the system to open, as the shell would. Like the Windows call of this
-        ''' name, returns a value above 32 when it was handed on and 32 or less when that failed.
+        ''' Hands file to the system to open: on Unix to xdg-open, which opens it with the desktop's
+        ''' program for it (a web page in its browser), elsewhere to the shell. Like the Windows call
+        ''' of this name, returns a value above 32 when it was handed on and 32 or less when that failed.
         ''' </summary>
         Public Shared Function ShellExecuteA(ByVal hwnd As Integer, ByVal operation As String, ByVal file As String, ByVal parameters As String, ByVal directory As String, ByVal showCmd As Integer) As Integer
             Try
-                Process.Start(file)
+                If Environment.OSVersion.Platform = PlatformID.Unix Then
+                    Process.Start("xdg-open", file)
+                Else
+                    Process.Start(file)
+                End If
                 Return 33
             Catch ex As Exception
                 Return 0
