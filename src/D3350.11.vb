@@ -238,7 +238,6 @@ Partial Public Class D3350
         ' then replaced with the value read.
         If MAlarmWrite.BackColor = Color.PaleGoldenrod Then MAlarmWrite.BackColor = Color.LightGray : UpdateMAlarmButtons()
         If MMonWrite.BackColor = Color.PaleGoldenrod Then MMonWrite.BackColor = Color.LightGray : UpdateMMonButtons()
-        If CheckGPIEn.BackColor = Color.PaleGoldenrod Then CntlRegWrite.BackColor = Color.LightGray : UpdateCntlRegButtons()
         ' Gives the board 500 ms before the readback.
         System.Threading.Thread.Sleep(500)
         ReadSelectedButton_Click(ReadSelectedButton, New System.EventArgs())
@@ -329,9 +328,9 @@ Partial Public Class D3350
     ''' </summary>
     Private Sub CheckStartCAPESR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckStartCAPESR.CheckedChanged
         WriteBusy = True
-        If Mid(MCAP1.Text, 1, 1) <> "N" And Mid(MCAP1.Text, 1, 1) <> "" And Mid(MCAP1.Text, 1, 1) <> "X" Then
+        If Mid(MCAP1.Text, 1, 1) <> "N" And Mid(MCAP1.Text, 1, 1) <> "" And Mid(MCAP1.Text, 1, 1) <> "X" And MCAP1.Text <> "--" And MCAP2.Text <> "--" And MCAP3.Text <> "--" And MCAP4.Text <> "--" Then
             ' When the box is being cleared or CheckCharger is set, the earlier snapshot is left
-            ' as it is. When MCAP1 has no reading, all four are set to 0.
+            ' as it is. When a cell has no reading, all four are set to 0.
             If CheckStartCAPESR.Checked And Not CheckCharger Then
                 StartCAP1Meas = Convert.ToDouble(MCAP1.Text)
                 StartCAP2Meas = Convert.ToDouble(MCAP2.Text)

@@ -609,7 +609,7 @@ Partial Public Class D3350
                 If Not NewCapMeasRunning And Not CheckCharger Then
                     ' Read the actual measurements when going to Active cap reading.
                     Bit4 = Mid(MCAP1.Text, 1, 1)
-                    If Bit4 <> "N" And Bit4 <> "" And Bit4 <> "X" And MCAP1.Text <> "--" Then
+                    If Bit4 <> "N" And Bit4 <> "" And Bit4 <> "X" And MCAP1.Text <> "--" And MCAP2.Text <> "--" And MCAP3.Text <> "--" And MCAP4.Text <> "--" Then
                         StartCAP1Meas = Convert.ToDouble(MCAP1.Text)
                         StartCAP2Meas = Convert.ToDouble(MCAP2.Text)
                         StartCAP3Meas = Convert.ToDouble(MCAP3.Text)

@@ -445,7 +445,7 @@ Partial Public Class D3350
 
                 End If
             End If
-            If Mid(MCAP1.Text, 1, 1) <> "N" And Mid(MCAP1.Text, 1, 1) <> "" And Mid(MCAP1.Text, 1, 1) <> "X" Then
+            If Mid(MCAP1.Text, 1, 1) <> "N" And Mid(MCAP1.Text, 1, 1) <> "" And Mid(MCAP1.Text, 1, 1) <> "X" And MCAP1.Text <> "--" And MCAP2.Text <> "--" And MCAP3.Text <> "--" And MCAP4.Text <> "--" Then
                 VCAPV1 = Convert.ToDouble(MCAP1.Text)
                 VCAPV2 = Convert.ToDouble(MCAP2.Text)
                 VCAPV3 = Convert.ToDouble(MCAP3.Text)

@@ -136,7 +136,7 @@ Partial Public Class D3350
                     If CheckCAPScale.BackColor = Color.LightCoral Then
 
                         MessageBox.Show("Please enter a number between 0mF and " & CAPTemp & "mF", "Warning", MessageBoxButtons.OK)
-                        CAPLOBox.Text = Format(0, "0.00")
+                        CAPLOBox.Text = Format(0, "0")
                         Label97.Text = "mF"
                     Else
                         MessageBox.Show("Please enter a number between 0F and " & CAPTemp & "F", "Warning", MessageBoxButtons.OK)
@@ -149,7 +149,7 @@ Partial Public Class D3350
 
             Else
                 If CheckCAPScale.BackColor = Color.LightCoral Then
-                    CAPLOBox.Text = Format(0, "0.00")
+                    CAPLOBox.Text = Format(0, "0")
                     Label97.Text = "mF"
                 Else
                     CAPLOBox.Text = Format(0, "0.000")
@@ -159,7 +159,7 @@ Partial Public Class D3350
 
             ' PaleGoldenrod marks text that differs from the applied CAPLo, compared in the format
             ' of the current unit.
-            If Label97.Text = "mF" And Not CAPLOBox.Text = Format(CAPLo, "0.00") Then
+            If Label97.Text = "mF" And Not CAPLOBox.Text = Format(CAPLo, "0") Then
                 CAPLOBox.BackColor = Color.PaleGoldenrod
             ElseIf Label97.Text = "F" And Not CAPLOBox.Text = Format(CAPLo, "0.000") Then
                 CAPLOBox.BackColor = Color.PaleGoldenrod
@@ -608,8 +608,8 @@ Partial Public Class D3350
         End If
 
         RBalCurr = VCAPMult * VCAPFB / (RloVCAP + RupVCAP)
-        ' With RloCAP1 OPEN or 0, the CAP1 divider adds no current.
-        If RloCAP1 > 0 Then
+        ' With RloCAP1 or RupCAP1 OPEN or 0, the CAP1 divider adds no current.
+        If RloCAP1 > 0 And RupCAP1 > 0 Then
             RExtCurr = (VCAPMult * VCAPFB) / (RloCAP1 + RupCAP1)
         Else : RExtCurr = 0
         End If

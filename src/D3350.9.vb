@@ -217,13 +217,17 @@ Partial Public Class D3350
 
             If File.Exists("LTC3350Data.dat") Then 'Read StoredData from file
                 Dim ReadData As New LTC3350PersistentData
-                Dim FileStreamRead As New FileStream("LTC3350Data.dat", FileMode.Open)
-                Dim BinaryFormatterRead As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                ' The defaults stand, and are saved on close, when the file cannot be read.
+                LoadDefaultResistorValues()
+                LoadDefaultSelectLevels()
+                Using FileStreamRead As New FileStream("LTC3350Data.dat", FileMode.Open)
+                    Dim BinaryFormatterRead As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
-                ReadData = BinaryFormatterRead.Deserialize(FileStreamRead)
-                LoadStoredResistorValues(ReadData)
-                LoadStoredSelectLevels(ReadData)
-                FileStreamRead.Close()
+                    ReadData = BinaryFormatterRead.Deserialize(FileStreamRead)
+                    LoadStoredResistorValues(ReadData)
+                    LoadStoredSelectLevels(ReadData)
+                    FileStreamRead.Close()
+                End Using
             Else 'Set DefaultData and write so it will be available on close
                 LoadDefaultResistorValues()
                 LoadDefaultSelectLevels()
@@ -256,6 +260,7 @@ Partial Public Class D3350
 
         Catch ex As Exception
             InitDone = False
+            MessageBox.Show("LTC3350 GUI: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         End Try
     End Sub
@@ -343,8 +348,8 @@ Partial Public Class D3350
             MsgBox("LTC3350 demo board not found!", MsgBoxStyle.OkOnly, "Error!")
         End If
         If Strings.Left(DC590B.strReadBuffer, 1) = "N" Then
-            MsgBox("LTC3350 demo board did not ACK!" & ControlChars.NewLine & _
-                   "Check device address ad click OK or Cancel to quit", MsgBoxStyle.OkCancel, "Error!")
+            If MsgBox("LTC3350 demo board did not ACK!" & ControlChars.NewLine & _
+                   "Check device address ad click OK or Cancel to quit", MsgBoxStyle.OkCancel, "Error!") = MsgBoxResult.Cancel Then End
         End If
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

@@ -44,6 +44,16 @@ Public Class DC590LinkTests
     End Sub
 
     <Fact>
+    Public Sub StartCAPESRBeforeAnyCellIsReadPulsesTheStartBit()
+        Dim Form As D3350 = StartForm()
+
+        Form.CheckStartCAPESR.Checked = True
+
+        Assert.False(Form.CheckStartCAPESR.Checked)
+        Assert.Equal("0000", Form.ReadRegister("17"))
+    End Sub
+
+    <Fact>
     Public Sub AnotherI2CAddressIsNotAnswered()
         Dim Form As D3350 = StartForm("1A=0003", "25=1000")
 

@@ -31,6 +31,19 @@ Public Class FormMemberTests
     End Sub
 
     <Fact>
+    Public Sub CAPScaleUpdatedWithGPIEnableIsReadBackInMilliFarads()
+        Dim Form As D3350 = StartForm()
+        Form.CheckUpdateEN.Checked = False
+        Form.CheckCAPScale.Checked = True
+        Form.CheckGPIEn.Checked = True
+
+        Handle(Form, "WriteStopButton_Click")
+
+        Assert.Equal("000A", Form.ReadRegister("17"))
+        Assert.Equal("mF", Form.Label124.Text)
+    End Sub
+
+    <Fact>
     Public Sub HardwareConfigCancelAndRestoreDefaults()
         Dim Form As D3350 = StartForm()
 
@@ -46,6 +59,20 @@ Public Class FormMemberTests
         Assert.Equal({"649", "162", "OPEN"}, {Form.RupVOUTval.Text, Form.RloVOUTval.Text, Form.RBalval.Text})
         Assert.Equal(649.0F, Form.RupVOUT)
         Assert.Equal(Color.White, Form.RupVOUTval.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub OpenUpperCAP1ResistorAddsNoTestCurrent()
+        Dim Form As D3350 = StartForm()
+        Form.RupCAP1val.Text = "OPEN"
+        Form.RloCAP1val.Text = "OPEN"
+        Handle(Form, "cmdApply_Click")
+        Dim Total As String = Form.ITestTotalval.Text
+
+        Form.RloCAP1val.Text = "100"
+        Handle(Form, "cmdApply_Click")
+
+        Assert.Equal(Total, Form.ITestTotalval.Text)
     End Sub
 
     <Fact>

@@ -12,4 +12,16 @@ Public Class FormStartTests
         Assert.Equal(0, Tabs.SelectedIndex)
         Assert.NotNull(Form.Logo.Image)
     End Sub
+
+    <Fact>
+    Public Sub DamagedDataFileIsReportedAndDefaultsStand()
+        IO.File.WriteAllText("LTC3350Data.dat", "not a data file")
+
+        Dim Form As D3350 = Nothing
+        Assert.Single(AnswerMessageBoxes(Sub() Form = StartForm()))
+        Form.Close()
+
+        Assert.Empty(AnswerMessageBoxes(Sub() Form = StartForm()))
+        Assert.Equal("649", Form.RupVOUTval.Text)
+    End Sub
 End Class
