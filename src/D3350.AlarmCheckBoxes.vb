@@ -1,7 +1,3 @@
-Imports System.Drawing.Color
-Imports System.Math
-Imports DevComponents.DotNetBar
-
 Partial Public Class D3350
     Inherits System.Windows.Forms.Form
 

@@ -1,12 +1,3 @@
-Imports System
-Imports System.Threading
-Imports TellaLix.GUI
-Imports System.Windows
-Imports System.Drawing.Bitmap
-Imports System.Windows.Forms
-Imports DevComponents.DotNetBar
-Imports DevComponents.Editors
-
 Partial Public Class D3350
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports DevComponents.DotNetBar
-
 Partial Public Class D3350
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "

@@ -1,5 +1,3 @@
-Imports TellaLix.DemoBoards.DC590ImportCode.FTDIindirect
-Imports System.IO.Ports
 Imports System.IO
 
 Partial Public Class D3350

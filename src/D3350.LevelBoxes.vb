@@ -1,12 +1,3 @@
-#Region "Imports"
-
-Imports System
-Imports TellaLix.IO
-Imports Microsoft.VisualBasic.ControlChars
-Imports Microsoft.VisualBasic
-
-#End Region ' Imports
-
 Partial Public Class D3350
     Inherits System.Windows.Forms.Form
 

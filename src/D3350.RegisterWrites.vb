@@ -1,12 +1,4 @@
 Option Explicit On
-Imports System.Threading
-Imports System.Threading.Thread
-Imports System.Math
-Imports System.Net.IPAddress
-Imports System.IO.Ports
-Imports System.Exception
-Imports System.BitConverter
-Imports TellaLix.VirtualInstrumentation
 
 Partial Public Class D3350
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports TellaLix.DemoBoards
 Partial Public Class D3350
     Inherits System.Windows.Forms.Form
 

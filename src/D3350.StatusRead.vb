@@ -1,7 +1,6 @@
 Option Explicit On
 Option Infer Off
 
-Imports System.Globalization.NumberStyles
 Partial Public Class D3350
     Inherits System.Windows.Forms.Form
 
