@@ -124,7 +124,7 @@ Partial Public Class D3350
                         CAPLOWriteBox.Text = "0" + Hex(CAPScaleNew)
 
                     ElseIf CAPScaleNew > 15 Then
-                        CAPLOWriteBox.Text = clr_alarms + Hex(CAPScaleNew)
+                        CAPLOWriteBox.Text = "00" + Hex(CAPScaleNew)
                     Else
                         CAPLOWriteBox.Text = "000" + Hex(CAPScaleNew)
 
@@ -213,7 +213,7 @@ Partial Public Class D3350
                 MinutesVal = Math.Round(MinutesVal, 0)
 
                 If HoursVal < 10 Then
-                    HoursStr = clr_alarms + Convert.ToString(HoursVal)
+                    HoursStr = "00" + Convert.ToString(HoursVal)
                 ElseIf HoursVal < 100 Then
                     HoursStr = "0" + Convert.ToString(HoursVal)
                 End If
@@ -238,7 +238,7 @@ Partial Public Class D3350
                     CAPESRWriteBox.Text = "0" + Hex(RsltTime)
 
                 ElseIf RsltTime > 15 Then
-                    CAPESRWriteBox.Text = clr_alarms + Hex(RsltTime)
+                    CAPESRWriteBox.Text = "00" + Hex(RsltTime)
                 Else
                     CAPESRWriteBox.Text = "000" + Hex(RsltTime)
 

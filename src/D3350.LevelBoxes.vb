@@ -368,7 +368,7 @@ Partial Public Class D3350
                     ElseIf tempnum > 255 Then
                         CAPUVWriteBox.Text = "0" + Hex(tempnum)
                     ElseIf tempnum > 15 Then
-                        CAPUVWriteBox.Text = clr_alarms + Hex(tempnum)
+                        CAPUVWriteBox.Text = "00" + Hex(tempnum)
                     Else
                         CAPUVWriteBox.Text = "000" + Hex(tempnum)
                     End If
@@ -413,7 +413,7 @@ Partial Public Class D3350
                     ElseIf tempnum > 255 Then
                         CAPOVWriteBox.Text = "0" + Hex(tempnum)
                     ElseIf tempnum > 15 Then
-                        CAPOVWriteBox.Text = clr_alarms + Hex(tempnum)
+                        CAPOVWriteBox.Text = "00" + Hex(tempnum)
                     Else
                         CAPOVWriteBox.Text = "000" + Hex(tempnum)
                     End If
@@ -455,7 +455,7 @@ Partial Public Class D3350
                     ElseIf tempnum > 255 Then
                         GPIUVWriteBox.Text = "0" + Hex(tempnum)
                     ElseIf tempnum > 15 Then
-                        GPIUVWriteBox.Text = clr_alarms + Hex(tempnum)
+                        GPIUVWriteBox.Text = "00" + Hex(tempnum)
                     Else
                         GPIUVWriteBox.Text = "000" + Hex(tempnum)
                     End If
@@ -497,7 +497,7 @@ Partial Public Class D3350
                     ElseIf tempnum > 255 Then
                         GPIOVWriteBox.Text = "0" + Hex(tempnum)
                     ElseIf tempnum > 15 Then
-                        GPIOVWriteBox.Text = clr_alarms + Hex(tempnum)
+                        GPIOVWriteBox.Text = "00" + Hex(tempnum)
                     Else
                         GPIOVWriteBox.Text = "000" + Hex(tempnum)
                     End If
@@ -542,7 +542,7 @@ Partial Public Class D3350
                     ElseIf tempnum > 255 Then
                         VINUVWriteBox.Text = "0" + Hex(tempnum)
                     ElseIf tempnum > 15 Then
-                        VINUVWriteBox.Text = clr_alarms + Hex(tempnum)
+                        VINUVWriteBox.Text = "00" + Hex(tempnum)
                     Else
                         VINUVWriteBox.Text = "000" + Hex(tempnum)
                     End If
@@ -586,7 +586,7 @@ Partial Public Class D3350
                     ElseIf tempnum > 255 Then
                         VINOVWriteBox.Text = "0" + Hex(tempnum)
                     ElseIf tempnum > 15 Then
-                        VINOVWriteBox.Text = clr_alarms + Hex(tempnum)
+                        VINOVWriteBox.Text = "00" + Hex(tempnum)
                     Else
                         VINOVWriteBox.Text = "000" + Hex(tempnum)
                     End If
@@ -631,7 +631,7 @@ Partial Public Class D3350
                     ElseIf tempnum > 255 Then
                         VCAPUVWriteBox.Text = "0" + Hex(tempnum)
                     ElseIf tempnum > 15 Then
-                        VCAPUVWriteBox.Text = clr_alarms + Hex(tempnum)
+                        VCAPUVWriteBox.Text = "00" + Hex(tempnum)
                     Else
                         VCAPUVWriteBox.Text = "000" + Hex(tempnum)
                     End If
@@ -673,7 +673,7 @@ Partial Public Class D3350
                     ElseIf tempnum > 255 Then
                         VCAPOVWriteBox.Text = "0" + Hex(tempnum)
                     ElseIf tempnum > 15 Then
-                        VCAPOVWriteBox.Text = clr_alarms + Hex(tempnum)
+                        VCAPOVWriteBox.Text = "00" + Hex(tempnum)
                     Else
                         VCAPOVWriteBox.Text = "000" + Hex(tempnum)
                     End If

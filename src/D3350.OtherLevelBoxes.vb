@@ -38,7 +38,7 @@ Partial Public Class D3350
                     ElseIf vtemp > 255 Then
                         VOUTUVWriteBox.Text = "0" & Hex(vtemp)
                     ElseIf vtemp > 15 Then
-                        VOUTUVWriteBox.Text = clr_alarms & Hex(vtemp)
+                        VOUTUVWriteBox.Text = "00" & Hex(vtemp)
                     Else
                         VOUTUVWriteBox.Text = "000" & Hex(vtemp)
                     End If
@@ -87,7 +87,7 @@ Partial Public Class D3350
                     ElseIf vtemp > 255 Then
                         VOUTOVWriteBox.Text = "0" & Hex(vtemp)
                     ElseIf vtemp > 15 Then
-                        VOUTOVWriteBox.Text = clr_alarms & Hex(vtemp)
+                        VOUTOVWriteBox.Text = "00" & Hex(vtemp)
                     Else
                         VOUTOVWriteBox.Text = "000" & Hex(vtemp)
                     End If
@@ -147,7 +147,7 @@ Partial Public Class D3350
                     ElseIf vtemp > 255 Then
                         IINOCWriteBox.Text = "0" & Hex(vtemp)
                     ElseIf vtemp > 15 Then
-                        IINOCWriteBox.Text = clr_alarms & Hex(vtemp)
+                        IINOCWriteBox.Text = "00" & Hex(vtemp)
                     Else
                         IINOCWriteBox.Text = "000" & Hex(vtemp)
                     End If
@@ -211,7 +211,7 @@ Partial Public Class D3350
                         ElseIf regval > 255 Then
                             IINOCWriteBox.Text = "0" & Hex(regval)
                         ElseIf regval > 15 Then
-                            IINOCWriteBox.Text = clr_alarms & Hex(regval)
+                            IINOCWriteBox.Text = "00" & Hex(regval)
                         Else
                             IINOCWriteBox.Text = "000" & Hex(regval)
                         End If
@@ -271,7 +271,7 @@ Partial Public Class D3350
                     ElseIf vtemp > 255 Then
                         ICHRGUCWriteBox.Text = "0" & Hex(vtemp)
                     ElseIf vtemp > 15 Then
-                        ICHRGUCWriteBox.Text = clr_alarms & Hex(vtemp)
+                        ICHRGUCWriteBox.Text = "00" & Hex(vtemp)
                     Else
                         ICHRGUCWriteBox.Text = "000" & Hex(vtemp)
                     End If
@@ -325,7 +325,7 @@ Partial Public Class D3350
                         ElseIf vtemp > 255 Then
                             ICHRGUCWriteBox.Text = "0" & Hex(vtemp)
                         ElseIf vtemp > 15 Then
-                            ICHRGUCWriteBox.Text = clr_alarms & Hex(vtemp)
+                            ICHRGUCWriteBox.Text = "00" & Hex(vtemp)
                         Else
                             ICHRGUCWriteBox.Text = "000" & Hex(vtemp)
                         End If
@@ -383,7 +383,7 @@ Partial Public Class D3350
                     ElseIf vtemp > 255 Then
                         VSHUNTWriteBox.Text = "0" & Hex(vtemp)
                     ElseIf vtemp > 15 Then
-                        VSHUNTWriteBox.Text = clr_alarms & Hex(vtemp)
+                        VSHUNTWriteBox.Text = "00" & Hex(vtemp)
                     Else
                         VSHUNTWriteBox.Text = "000" & Hex(vtemp)
                     End If
@@ -436,7 +436,7 @@ Partial Public Class D3350
                     ElseIf vtemp > 255 Then
                         DTempColdWriteBox.Text = "0" & Hex(vtemp)
                     ElseIf vtemp > 15 Then
-                        DTempColdWriteBox.Text = clr_alarms & Hex(vtemp)
+                        DTempColdWriteBox.Text = "00" & Hex(vtemp)
                     Else
                         DTempColdWriteBox.Text = "000" & Hex(vtemp)
                     End If
@@ -483,7 +483,7 @@ Partial Public Class D3350
                     ElseIf vtemp > 255 Then
                         DTempHotWriteBox.Text = "0" & Hex(vtemp)
                     ElseIf vtemp > 15 Then
-                        DTempHotWriteBox.Text = clr_alarms & Hex(vtemp)
+                        DTempHotWriteBox.Text = "00" & Hex(vtemp)
                     Else
                         DTempHotWriteBox.Text = "000" & Hex(vtemp)
                     End If
@@ -552,7 +552,7 @@ Partial Public Class D3350
                         ElseIf vtemp > 255 Then
                             ESRHIWriteBox.Text = "0" & Hex(vtemp)
                         ElseIf vtemp > 15 Then
-                            ESRHIWriteBox.Text = clr_alarms & Hex(vtemp)
+                            ESRHIWriteBox.Text = "00" & Hex(vtemp)
                         Else
                             ESRHIWriteBox.Text = "000" & Hex(vtemp)
                         End If

@@ -122,15 +122,14 @@ Partial Public Class D3350
         If CheckMCAPOV.Checked Then new_bin = new_bin + 2
         If CheckMCAPUV.Checked Then new_bin = new_bin + 1
 
-        ' Pads to four hex digits. The "00" pad comes from clr_alarms, so this width depends on
-        ' that constant staying "00". For example, 20 gives "00" + "14" = "0014", 291 gives
-        ' "0123", and 5 gives "0005".
+        ' Pads to four hex digits. For example, 20 gives "00" + "14" = "0014", 291 gives "0123",
+        ' and 5 gives "0005".
         If new_bin > 4095 Then
             new_hex = Hex(new_bin)
         ElseIf new_bin > 255 Then
             new_hex = "0" + Hex(new_bin)
         ElseIf new_bin > 15 Then
-            new_hex = clr_alarms + Hex(new_bin)
+            new_hex = "00" + Hex(new_bin)
         Else : new_hex = "000" + Hex(new_bin)
         End If
         MAlarmWrite.BackColor = Color.PaleGoldenrod
@@ -164,14 +163,13 @@ Partial Public Class D3350
         If CheckCCapOV.Checked Then new_bin = new_bin + 2
         If CheckCCAPUV.Checked Then new_bin = new_bin + 1
 
-        ' Same four-digit padding as in UpdateM_AlarmReg, including its reliance on clr_alarms
-        ' being "00".
+        ' Same four-digit padding as in UpdateM_AlarmReg.
         If new_bin > 4095 Then
             new_hex = Hex(new_bin)
         ElseIf new_bin > 255 Then
             new_hex = "0" + Hex(new_bin)
         ElseIf new_bin > 15 Then
-            new_hex = clr_alarms + Hex(new_bin)
+            new_hex = "00" + Hex(new_bin)
         Else : new_hex = "000" + Hex(new_bin)
         End If
         CAlarmWrite.BackColor = Color.PaleGoldenrod
@@ -202,7 +200,7 @@ Partial Public Class D3350
         If new_bin > 255 Then
             new_hex = "0" + Hex(new_bin)
         ElseIf new_bin > 15 Then
-            new_hex = clr_alarms + Hex(new_bin)
+            new_hex = "00" + Hex(new_bin)
         Else : new_hex = "000" + Hex(new_bin)
         End If
         MMonWrite.BackColor = Color.PaleGoldenrod

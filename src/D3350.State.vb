@@ -4,12 +4,8 @@ Partial Public Class D3350
     Public InitDone As Boolean = False
     Public Linduino As Boolean = False
 
-    ''' <summary>
-    ''' Both defaults come from the private constants declared below. Visual Basic resolves a
-    ''' constant regardless of where it is declared.
-    ''' </summary>
-    Public Write3350Addr As String = ichrg_uc_lvl
-    Public Read3350Addr As String = dtemp_cold_lvl
+    Public Write3350Addr As String = "12"
+    Public Read3350Addr As String = "13"
     Public StartCAP1Meas As Double = 0.0
     Public StartCAP2Meas As Double = 0.0
     Public StartCAP3Meas As Double = 0.0
