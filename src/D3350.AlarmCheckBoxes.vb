@@ -15,7 +15,7 @@ Partial Public Class D3350
         ' Every bit block below has three outcomes. If the bit is set, the box is checked. If
         ' the bit is clear but the box is still checked, the alarm was latched and is now
         ' gone. Otherwise the bit was never seen set.
-        If ((ReadReg And &H80) = &H80) Then
+        If ((ReadReg And cap_lo) = cap_lo) Then
             ' Changing Checked raises CheckCCAPLo_CheckedChanged. While CheckUpdateEN is
             ' ticked, that handler calls WriteStopButton_Click, so a refresh that newly sets
             ' this bit also triggers that call.
@@ -39,7 +39,7 @@ Partial Public Class D3350
             CheckCCAPLo.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H40) = &H40) Then
+        If ((ReadReg And esr_hi) = esr_hi) Then
             CheckCESRHi.Checked = True
             CheckCESRHi.BackColor = Color.PaleGreen
         ElseIf CheckCESRHi.Checked = True Then 'Faulted and cleared
@@ -50,7 +50,7 @@ Partial Public Class D3350
             CheckCESRHi.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H20) = &H20) Then
+        If ((ReadReg And dtemp_hot) = dtemp_hot) Then
             CheckCDTHot.Checked = True
             CheckCDTHot.BackColor = Color.PaleGreen
         ElseIf CheckCDTHot.Checked = True Then 'Faulted and cleared
@@ -61,7 +61,7 @@ Partial Public Class D3350
             CheckCDTHot.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H10) = &H10) Then
+        If ((ReadReg And dtemp_cold) = dtemp_cold) Then
             CheckCDTCold.Checked = True
             CheckCDTCold.BackColor = Color.PaleGreen
         ElseIf CheckCDTCold.Checked = True Then 'Faulted and cleared
@@ -72,7 +72,7 @@ Partial Public Class D3350
             CheckCDTCold.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H8) = &H8) Then
+        If ((ReadReg And ichrg_uc) = ichrg_uc) Then
             CheckCICUC.Checked = True
             CheckCICUC.BackColor = Color.PaleGreen
         ElseIf CheckCICUC.Checked = True Then 'Faulted and cleared
@@ -83,7 +83,7 @@ Partial Public Class D3350
             CheckCICUC.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H4) = &H4) Then
+        If ((ReadReg And iin_oc) = iin_oc) Then
             CheckCIINOC.Checked = True
             CheckCIINOC.BackColor = Color.PaleGreen
         ElseIf CheckCIINOC.Checked = True Then 'Faulted and cleared
@@ -94,7 +94,7 @@ Partial Public Class D3350
             CheckCIINOC.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H2) = &H2) Then
+        If ((ReadReg And vout_ov) = vout_ov) Then
             CheckCVOUTOV.Checked = True
             CheckCVOUTOV.BackColor = Color.PaleGreen
         ElseIf CheckCVOUTOV.Checked = True Then 'Faulted and cleared
@@ -105,7 +105,7 @@ Partial Public Class D3350
             CheckCVOUTOV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H1) = &H1) Then
+        If ((ReadReg And vout_uv) = vout_uv) Then
             CheckCVOUTUV.Checked = True
             CheckCVOUTUV.BackColor = Color.PaleGreen
         ElseIf CheckCVOUTUV.Checked = True Then 'Faulted and cleared
@@ -119,7 +119,7 @@ Partial Public Class D3350
         ' The second byte, digits 3-4, holds bits 7..0 and is decoded with the same three-way
         ' rule.
         ReadReg = Convert.ToByte(Mid(CAlarmRead.Text, 3, 2), 16)
-        If ((ReadReg And &H80) = &H80) Then
+        If ((ReadReg And vcap_ov) = vcap_ov) Then
             CheckCVCAPOV.Checked = True
             CheckCVCAPOV.BackColor = Color.PaleGreen
         ElseIf CheckCVCAPOV.Checked = True Then 'Faulted and cleared
@@ -130,7 +130,7 @@ Partial Public Class D3350
             CheckCVCAPOV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H40) = &H40) Then
+        If ((ReadReg And vcap_uv) = vcap_uv) Then
             CheckCVCAPUV.Checked = True
             CheckCVCAPUV.BackColor = Color.PaleGreen
         ElseIf CheckCVCAPUV.Checked = True Then 'Faulted and cleared
@@ -141,7 +141,7 @@ Partial Public Class D3350
             CheckCVCAPUV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H20) = &H20) Then
+        If ((ReadReg And vin_ov) = vin_ov) Then
             CheckCVINOV.Checked = True
             CheckCVINOV.BackColor = Color.PaleGreen
         ElseIf CheckCVINOV.Checked = True Then 'Faulted and cleared
@@ -152,7 +152,7 @@ Partial Public Class D3350
             CheckCVINOV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H10) = &H10) Then
+        If ((ReadReg And vin_uv) = vin_uv) Then
             CheckCVINUV.Checked = True
             CheckCVINUV.BackColor = Color.PaleGreen
         ElseIf CheckCVINUV.Checked = True Then 'Faulted and cleared
@@ -163,7 +163,7 @@ Partial Public Class D3350
             CheckCVINUV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H8) = &H8) Then
+        If ((ReadReg And GPI_ov) = GPI_ov) Then
             CheckCGPMonOV.Checked = True
             CheckCGPMonOV.BackColor = Color.PaleGreen
         ElseIf CheckCGPMonOV.Checked = True Then 'Faulted and cleared
@@ -174,7 +174,7 @@ Partial Public Class D3350
             CheckCGPMonOV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H4) = &H4) Then
+        If ((ReadReg And GPI_uv) = GPI_uv) Then
             CheckCGPMonUV.Checked = True
             CheckCGPMonUV.BackColor = Color.PaleGreen
         ElseIf CheckCGPMonUV.Checked = True Then 'Faulted and cleared
@@ -185,7 +185,7 @@ Partial Public Class D3350
             CheckCGPMonUV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H2) = &H2) Then
+        If ((ReadReg And cap_ov) = cap_ov) Then
             CheckCCapOV.Checked = True
             CheckCCapOV.BackColor = Color.PaleGreen
         ElseIf CheckCCapOV.Checked = True Then 'Faulted and cleared
@@ -196,7 +196,7 @@ Partial Public Class D3350
             CheckCCapOV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H1) = &H1) Then
+        If ((ReadReg And cap_uv) = cap_uv) Then
             CheckCCAPUV.Checked = True
             CheckCCAPUV.BackColor = Color.PaleGreen
         ElseIf CheckCCAPUV.Checked = True Then 'Faulted and cleared
@@ -220,7 +220,7 @@ Partial Public Class D3350
         ' UpdateM_AlarmReg, and when CheckUpdateEN is ticked it also calls
         ' WriteStopButton_Click. The colour is set afterwards so that PaleGoldenrod from the
         ' handler is overwritten.
-        If ((ReadReg And &H80) = &H80) Then
+        If ((ReadReg And cap_lo) = cap_lo) Then
             CheckMCAPLo.Checked = True
             CheckMCAPLo.BackColor = Color.PaleGreen
         Else
@@ -228,7 +228,7 @@ Partial Public Class D3350
             CheckMCAPLo.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H40) = &H40) Then
+        If ((ReadReg And esr_hi) = esr_hi) Then
             CheckMESRHi.Checked = True
             CheckMESRHi.BackColor = Color.PaleGreen
         Else
@@ -236,7 +236,7 @@ Partial Public Class D3350
             CheckMESRHi.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H20) = &H20) Then
+        If ((ReadReg And dtemp_hot) = dtemp_hot) Then
             CheckMDTHot.Checked = True
             CheckMDTHot.BackColor = Color.PaleGreen
         Else
@@ -244,7 +244,7 @@ Partial Public Class D3350
             CheckMDTHot.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H10) = &H10) Then
+        If ((ReadReg And dtemp_cold) = dtemp_cold) Then
             CheckMDTCold.Checked = True
             CheckMDTCold.BackColor = Color.PaleGreen
         Else
@@ -252,7 +252,7 @@ Partial Public Class D3350
             CheckMDTCold.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H8) = &H8) Then
+        If ((ReadReg And ichrg_uc) = ichrg_uc) Then
             CheckMICUC.Checked = True
             CheckMICUC.BackColor = Color.PaleGreen
         Else
@@ -260,7 +260,7 @@ Partial Public Class D3350
             CheckMICUC.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H4) = &H4) Then
+        If ((ReadReg And iin_oc) = iin_oc) Then
             CheckMIINOC.Checked = True
             CheckMIINOC.BackColor = Color.PaleGreen
         Else
@@ -268,7 +268,7 @@ Partial Public Class D3350
             CheckMIINOC.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H2) = &H2) Then
+        If ((ReadReg And vout_ov) = vout_ov) Then
             CheckMVOUTOV.Checked = True
             CheckMVOUTOV.BackColor = Color.PaleGreen
         Else
@@ -276,7 +276,7 @@ Partial Public Class D3350
             CheckMVOUTOV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H1) = &H1) Then
+        If ((ReadReg And vout_uv) = vout_uv) Then
             CheckMVOUTUV.Checked = True
             CheckMVOUTUV.BackColor = Color.PaleGreen
         Else
@@ -287,7 +287,7 @@ Partial Public Class D3350
         ' The second byte covers bits 7..0 in the same order as the C alarm second byte, so
         ' the same bit drives the matching C and M box.
         ReadReg = Convert.ToByte(Mid(MAlarmWrite.Text, 3, 2), 16)
-        If ((ReadReg And &H80) = &H80) Then
+        If ((ReadReg And vcap_ov) = vcap_ov) Then
             CheckMVCAPOV.Checked = True
             CheckMVCAPOV.BackColor = Color.PaleGreen
         Else
@@ -295,7 +295,7 @@ Partial Public Class D3350
             CheckMVCAPOV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H40) = &H40) Then
+        If ((ReadReg And vcap_uv) = vcap_uv) Then
             CheckMVCAPUV.Checked = True
             CheckMVCAPUV.BackColor = Color.PaleGreen
         Else
@@ -303,7 +303,7 @@ Partial Public Class D3350
             CheckMVCAPUV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H20) = &H20) Then
+        If ((ReadReg And vin_ov) = vin_ov) Then
             CheckMVINOV.Checked = True
             CheckMVINOV.BackColor = Color.PaleGreen
         Else
@@ -311,7 +311,7 @@ Partial Public Class D3350
             CheckMVINOV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H10) = &H10) Then
+        If ((ReadReg And vin_uv) = vin_uv) Then
             CheckMVINUV.Checked = True
             CheckMVINUV.BackColor = Color.PaleGreen
         Else
@@ -319,7 +319,7 @@ Partial Public Class D3350
             CheckMVINUV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H8) = &H8) Then
+        If ((ReadReg And GPI_ov) = GPI_ov) Then
             CheckMGPMonOV.Checked = True
             CheckMGPMonOV.BackColor = Color.PaleGreen
         Else
@@ -327,7 +327,7 @@ Partial Public Class D3350
             CheckMGPMonOV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H4) = &H4) Then
+        If ((ReadReg And GPI_uv) = GPI_uv) Then
             CheckMGPMonUV.Checked = True
             CheckMGPMonUV.BackColor = Color.PaleGreen
         Else
@@ -335,7 +335,7 @@ Partial Public Class D3350
             CheckMGPMonUV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H2) = &H2) Then
+        If ((ReadReg And cap_ov) = cap_ov) Then
             CheckMCAPOV.Checked = True
             CheckMCAPOV.BackColor = Color.PaleGreen
         Else
@@ -343,7 +343,7 @@ Partial Public Class D3350
             CheckMCAPOV.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H1) = &H1) Then
+        If ((ReadReg And cap_uv) = cap_uv) Then
             CheckMCAPUV.Checked = True
             CheckMCAPUV.BackColor = Color.PaleGreen
         Else
@@ -360,7 +360,7 @@ Partial Public Class D3350
         ' Bits &H80..&H04 of the first byte are ignored. For example, "FE" shows only the &H02
         ' box as checked.
         ReadReg = Convert.ToByte(Mid(MMonWrite.Text, 1, 2), 16)
-        If ((ReadReg And &H2) = &H2) Then
+        If ((ReadReg And power_returned) = power_returned) Then
             CheckMPowerReturned.Checked = True
             CheckMPowerReturned.BackColor = Color.PaleGreen
         Else
@@ -368,7 +368,7 @@ Partial Public Class D3350
             CheckMPowerReturned.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H1) = &H1) Then
+        If ((ReadReg And power_failed) = power_failed) Then
             CheckMPowerFailed.Checked = True
             CheckMPowerFailed.BackColor = Color.PaleGreen
         Else
@@ -377,7 +377,7 @@ Partial Public Class D3350
         End If
 
         ReadReg = Convert.ToByte(Mid(MMonWrite.Text, 3, 2), 16)
-        If ((ReadReg And &H80) = &H80) Then
+        If ((ReadReg And esr_low_qor) = esr_low_qor) Then
             CheckMESRLowQ.Checked = True
             CheckMESRLowQ.BackColor = Color.PaleGreen
         Else
@@ -385,7 +385,7 @@ Partial Public Class D3350
             CheckMESRLowQ.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H40) = &H40) Then
+        If ((ReadReg And esr_failed) = esr_failed) Then
             CheckMESRFailed.Checked = True
             CheckMESRFailed.BackColor = Color.PaleGreen
         Else
@@ -393,7 +393,7 @@ Partial Public Class D3350
             CheckMESRFailed.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H20) = &H20) Then
+        If ((ReadReg And cap_failed) = cap_failed) Then
             CheckMCAPFailed.Checked = True
             CheckMCAPFailed.BackColor = Color.PaleGreen
         Else
@@ -401,7 +401,7 @@ Partial Public Class D3350
             CheckMCAPFailed.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H10) = &H10) Then
+        If ((ReadReg And esr_done) = esr_done) Then
             CheckMESRDone.Checked = True
             CheckMESRDone.BackColor = Color.PaleGreen
         Else
@@ -409,7 +409,7 @@ Partial Public Class D3350
             CheckMESRDone.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H8) = &H8) Then
+        If ((ReadReg And cap_done) = cap_done) Then
             CheckMCAPDone.Checked = True
             CheckMCAPDone.BackColor = Color.PaleGreen
         Else
@@ -417,7 +417,7 @@ Partial Public Class D3350
             CheckMCAPDone.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H4) = &H4) Then
+        If ((ReadReg And pending) = pending) Then
             CheckMPending.Checked = True
             CheckMPending.BackColor = Color.PaleGreen
         Else
@@ -425,7 +425,7 @@ Partial Public Class D3350
             CheckMPending.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H2) = &H2) Then
+        If ((ReadReg And scheduled) = scheduled) Then
             CheckMScheduled.Checked = True
             CheckMScheduled.BackColor = Color.PaleGreen
         Else
@@ -433,7 +433,7 @@ Partial Public Class D3350
             CheckMScheduled.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H1) = &H1) Then
+        If ((ReadReg And active) = active) Then
             CheckMActive.Checked = True
             CheckMActive.BackColor = Color.PaleGreen
         Else
@@ -450,7 +450,7 @@ Partial Public Class D3350
         ' Bits &H02 and &H01 use the usual colours, green when set. Bits &H08 and &H04 are
         ' inverted below.
         ReadReg = Convert.ToByte(Mid(CntlRegWrite.Text, 3, 2), 16)
-        If ((ReadReg And &H2) = &H2) Then
+        If ((ReadReg And GPI_en) = GPI_en) Then
             CheckGPIEn.Checked = True
             CheckGPIEn.BackColor = Color.PaleGreen
         Else
@@ -458,7 +458,7 @@ Partial Public Class D3350
             CheckGPIEn.BackColor = Color.LightCoral
         End If
 
-        If ((ReadReg And &H1) = &H1) Then
+        If ((ReadReg And strt_capesr) = strt_capesr) Then
             CheckStartCAPESR.Checked = True
             CheckStartCAPESR.BackColor = Color.PaleGreen
         Else
@@ -467,7 +467,7 @@ Partial Public Class D3350
         End If
 
         ' Inverted colours: a set bit shows coral and a clear bit shows green.
-        If ((ReadReg And &H8) = &H8) Then
+        If ((ReadReg And cap_scale_small) = cap_scale_small) Then
             CheckCAPScale.Checked = True
             CheckCAPScale.BackColor = Color.LightCoral
         Else
@@ -477,7 +477,7 @@ Partial Public Class D3350
 
         ' Also inverted. Seeing this bit set lowers NewCapMeasRunning and CheckCharger on
         ' every refresh where it is set. Whether they were raised before does not matter.
-        If ((ReadReg And &H4) = &H4) Then
+        If ((ReadReg And cap_meas_stop) = cap_meas_stop) Then
             CheckCAPStop.Checked = True
             CheckCAPStop.BackColor = Color.LightCoral
             If NewCapMeasRunning Then

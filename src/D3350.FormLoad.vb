@@ -43,46 +43,46 @@ Partial Public Class D3350
     Public Sub LoadDefaultResistorValues()
         ' Set default values for resistors in Ohms
         RupVPFI = RupVPFIdef  'Upper resistor used in divider to set UVOV levels for VPFI
-        RloVPFI = 100 'Lower resistor used in divider to set UVOV levels for VPFI
+        RloVPFI = RloVPFIdef 'Lower resistor used in divider to set UVOV levels for VPFI
         RupVCAP = RupVCAPdef   'Upper resistor used in divider to set UVOV levels for VCAP
         RloVCAP = RloVCAPdef   'Lower resistor used in divider to set UVOV levels for VCAP
-        RupCAP1 = -1     'CAP1 is not used as an input for LTC3350
-        RloCAP1 = -1     'CAP1 is not used as an input for LTC3350
+        RupCAP1 = RupCAP1def     'CAP1 is not used as an input for LTC3350
+        RloCAP1 = RloCAP1def     'CAP1 is not used as an input for LTC3350
         RupVOUT = RupVOUTdef  'Upper resistor used in divider to set UVOV levels for VOUT
         RloVOUT = RloVOUTdef    'Lower resistor used in divider to set UVOV levels for VOUT
         RITST = RITSTdef   'Resistor used to set internal current source/comparator thresholds
-        REXT = -1  'Resistor connected to the TIMER pin on the LTC3350
-        RBal = -1    'Resistor connected from VBal to VPFI on LTC3350
-        RSNSC = 6       'SNS- and SNS+ input pins not shorted together
+        REXT = REXTdef  'Resistor connected to the TIMER pin on the LTC3350
+        RBal = RBaldef    'Resistor connected from VBal to VPFI on LTC3350
+        RSNSC = RSNSCdef       'SNS- and SNS+ input pins not shorted together
         RSNSI = RSNSIdef   'Charge Current Sense Resistor Value
         RT = RTdef   'Resistance connected to the RT pin of the LTC3350
-        RupVPFItrnc = 1  'Nominal value for upper resistor used in divider to monitor voltage level on VPFI
-        RloVPFItrnc = 1  'Nominal value for lower resistor used in divider to monitor voltage level on VPFI
-        RupVCAPtrnc = 1  'Nominal value for upper resistor used in divider to monitor voltage level on VCAP
-        RloVCAPtrnc = 1  'Nominal value for lower resistor used in divider to monitor voltage level on VCAP
-        RupVOUTtrnc = 1  'Nominal value for upper resistor used in divider to monitor voltage level on VOUT
-        RloVOUTtrnc = 1  'Nominal value for lower resistor used in divider to monitor voltage level on VOUT
+        RupVPFItrnc = RupVPFIdeftol  'Nominal value for upper resistor used in divider to monitor voltage level on VPFI
+        RloVPFItrnc = RloVPFIdeftol  'Nominal value for lower resistor used in divider to monitor voltage level on VPFI
+        RupVCAPtrnc = RupVCAPdeftol  'Nominal value for upper resistor used in divider to monitor voltage level on VCAP
+        RloVCAPtrnc = RloVCAPdeftol  'Nominal value for lower resistor used in divider to monitor voltage level on VCAP
+        RupVOUTtrnc = RupVOUTdeftol  'Nominal value for upper resistor used in divider to monitor voltage level on VOUT
+        RloVOUTtrnc = RloVOUTdeftol  'Nominal value for lower resistor used in divider to monitor voltage level on VOUT
     End Sub
     Public Sub LoadDefaultSelectLevels()
         CAPScaleSmall = False
         'sets defaults for trip levels
         VINUV = VINUVdef    'Input Undervoltage
-        VINOV = 13.2003    'Input Overvoltage
+        VINOV = VINOVdef    'Input Overvoltage
         VOUTUV = VOUTUVdef   'Output Undervoltage
-        VOUTOV = 13.2003   'Output Overvoltage
+        VOUTOV = VOUTOVdef   'Output Overvoltage
         IINOC = IINOCdef    'Input overcurrent
-        VCAPFB = 1.2
+        VCAPFB = VCAPFBdef
         VCAPUV = VCAPUVdef
         VCAPOV = VCAPOVdef   'Over voltage on VCAP
         ICHRGUC = ICHRGUCdef
         VSHUNT = VSHUNTdef
-        CAPESRPer = 0
+        CAPESRPer = CAPESRPerdef
         ESRHi = ESRHidef
-        CAPLo = 0
+        CAPLo = CAPLodef
         CAPUV = CAPUVdef
         CAPOV = CAPOVdef
-        GPIUV = 0
-        GPIOV = 5
+        GPIUV = GPIUVdef
+        GPIOV = GPIOVdef
         DTempCold = DTempColddef
         DTempHot = DTempHotdef
     End Sub

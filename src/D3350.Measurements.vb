@@ -38,7 +38,7 @@ Partial Public Class D3350
         ' The first two hex characters are the high byte. Bit 7 down to bit 0 map to the eight
         ' labels in the order below.
         ReadByte = Convert.ToByte(TempAlarm, 16)
-        If (ReadByte And 128) = 128 Then
+        If (ReadByte And cap_lo) = cap_lo Then
             'Set Capacitance Low Alarm to On
             LabelCAPLo.Text = "Capacitance Low (1)"
             LabelCAPLo.BackColor = Color.LightCoral
@@ -47,7 +47,7 @@ Partial Public Class D3350
             LabelCAPLo.Text = "Capacitance Low (0)"
             LabelCAPLo.BackColor = Color.LightGray
         End If
-        If (ReadByte And 64) = 64 Then
+        If (ReadByte And esr_hi) = esr_hi Then
             'Set ESR High Alarm to On
             LabelESRHi.Text = "ESR High (1)"
             LabelESRHi.BackColor = Color.LightCoral
@@ -56,7 +56,7 @@ Partial Public Class D3350
             LabelESRHi.Text = "ESR High (0)"
             LabelESRHi.BackColor = Color.LightGray
         End If
-        If (ReadByte And 32) = 32 Then
+        If (ReadByte And dtemp_hot) = dtemp_hot Then
             'Set Die Temp Hot Alarm to On
             LabelDTHot.Text = "Die Temp Hot (1)"
             LabelDTHot.BackColor = Color.LightCoral
@@ -65,7 +65,7 @@ Partial Public Class D3350
             LabelDTHot.Text = "Die Temp Hot (0)"
             LabelDTHot.BackColor = Color.LightGray
         End If
-        If (ReadByte And 16) = 16 Then
+        If (ReadByte And dtemp_cold) = dtemp_cold Then
             'Set Die Temp Cold Alarm to On
             LabelDTCold.Text = "Die Temp Cold (1)"
             LabelDTCold.BackColor = Color.LightCoral
@@ -74,7 +74,7 @@ Partial Public Class D3350
             LabelDTCold.Text = "Die Temp Cold (0)"
             LabelDTCold.BackColor = Color.LightGray
         End If
-        If (ReadByte And 8) = 8 Then
+        If (ReadByte And ichrg_uc) = ichrg_uc Then
             'Set Charge UC Alarm to On
             LabelICUC.Text = "Chrg UC (1)"
             LabelICUC.BackColor = Color.LightCoral
@@ -83,7 +83,7 @@ Partial Public Class D3350
             LabelICUC.Text = "Chrg UC (0)"
             LabelICUC.BackColor = Color.LightGray
         End If
-        If (ReadByte And 4) = 4 Then
+        If (ReadByte And iin_oc) = iin_oc Then
             'Set IIN OC Alarm to On
             LabelIINOC.Text = "Input OC (1)"
             LabelIINOC.BackColor = Color.LightCoral
@@ -92,7 +92,7 @@ Partial Public Class D3350
             LabelIINOC.Text = "Input OC (0)"
             LabelIINOC.BackColor = Color.LightGray
         End If
-        If (ReadByte And 2) = 2 Then
+        If (ReadByte And vout_ov) = vout_ov Then
             'Set VOUT OV Alarm to On
             LabelVOUTOV.Text = "VOUT OV (1)"
             LabelVOUTOV.BackColor = Color.LightCoral
@@ -101,7 +101,7 @@ Partial Public Class D3350
             LabelVOUTOV.Text = "VOUT OV (0)"
             LabelVOUTOV.BackColor = Color.LightGray
         End If
-        If (ReadByte And 1) = 1 Then
+        If (ReadByte And vout_uv) = vout_uv Then
             'Set VOUT UV Alarm to On
             LabelVOUTUV.Text = "VOUT UV (1)"
             LabelVOUTUV.BackColor = Color.LightCoral
@@ -115,7 +115,7 @@ Partial Public Class D3350
         ' The third and fourth hex characters are the low byte, with its own eight flags. Anything
         ' past the fourth character is ignored.
         ReadByte = Convert.ToByte(TempAlarm, 16)
-        If (ReadByte And 128) = 128 Then
+        If (ReadByte And vcap_ov) = vcap_ov Then
             'Set VCAP OV to On
             LabelVCAPOV.Text = "VCAP OV (1)"
             LabelVCAPOV.BackColor = Color.LightCoral
@@ -124,7 +124,7 @@ Partial Public Class D3350
             LabelVCAPOV.Text = "VCAP OV (0)"
             LabelVCAPOV.BackColor = Color.LightGray
         End If
-        If (ReadByte And 64) = 64 Then
+        If (ReadByte And vcap_uv) = vcap_uv Then
             'Set VCAP UV to On
             LabelVCAPUV.Text = "VCAP UV (1)"
             LabelVCAPUV.BackColor = Color.LightCoral
@@ -133,7 +133,7 @@ Partial Public Class D3350
             LabelVCAPUV.Text = "VCAP UV (0)"
             LabelVCAPUV.BackColor = Color.LightGray
         End If
-        If (ReadByte And 32) = 32 Then
+        If (ReadByte And vin_ov) = vin_ov Then
             'Set VIN OV to On
             LabelVINOV.Text = "VIN OV (1)"
             LabelVINOV.BackColor = Color.LightCoral
@@ -142,7 +142,7 @@ Partial Public Class D3350
             LabelVINOV.Text = "VIN OV (0)"
             LabelVINOV.BackColor = Color.LightGray
         End If
-        If (ReadByte And 16) = 16 Then
+        If (ReadByte And vin_uv) = vin_uv Then
             'Set VIN UV to On
             LabelVINUV.Text = "VIN UV (1)"
             LabelVINUV.BackColor = Color.LightCoral
@@ -151,7 +151,7 @@ Partial Public Class D3350
             LabelVINUV.Text = "VIN UV (0)"
             LabelVINUV.BackColor = Color.LightGray
         End If
-        If (ReadByte And 8) = 8 Then
+        If (ReadByte And GPI_ov) = GPI_ov Then
             'Set GPI OV to On
             LabelGPIOV.Text = "GPI OV (1)"
             LabelGPIOV.BackColor = Color.LightCoral
@@ -160,7 +160,7 @@ Partial Public Class D3350
             LabelGPIOV.Text = "GPI OV (0)"
             LabelGPIOV.BackColor = Color.LightGray
         End If
-        If (ReadByte And 4) = 4 Then
+        If (ReadByte And GPI_uv) = GPI_uv Then
             'Set GPI UV to On
             LabelGPIUV.Text = "GPI UV (1)"
             LabelGPIUV.BackColor = Color.LightCoral
@@ -169,7 +169,7 @@ Partial Public Class D3350
             LabelGPIUV.Text = "GPI UV (0)"
             LabelGPIUV.BackColor = Color.LightGray
         End If
-        If (ReadByte And 2) = 2 Then
+        If (ReadByte And cap_ov) = cap_ov Then
             'Set CAP OV to On
             LabelCAPOV.Text = "CAP OV (1)"
             LabelCAPOV.BackColor = Color.LightCoral
@@ -178,7 +178,7 @@ Partial Public Class D3350
             LabelCAPOV.Text = "CAP OV (0)"
             LabelCAPOV.BackColor = Color.LightGray
         End If
-        If (ReadByte And 1) = 1 Then
+        If (ReadByte And cap_uv) = cap_uv Then
             'Set CAP UV to On
             LabelCAPUV.Text = "CAP UV (1)"
             LabelCAPUV.BackColor = Color.LightCoral
@@ -204,13 +204,13 @@ Partial Public Class D3350
         If Len(ValueRead) >= 4 Then
             ReadByte1 = Convert.ToByte(Mid(ValueRead, 1, 2), 16)
             'Strip The Sign Bit
-            If (ReadByte1 And 128) = 128 Then
+            If (ReadByte1 And ADSign) = ADSign Then
                 SignBit = True
             Else 'False Sign Bit
                 SignBit = False
             End If
             'Remove Sign Bit from High Byte
-            ReadByte1 = ReadByte1 And 127
+            ReadByte1 = ReadByte1 And ADHighValue
             ReadValue = Convert.ToInt32(ReadByte1)
             'Move values to high byte
             ReadValue = ReadValue * 256

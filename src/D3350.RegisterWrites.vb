@@ -285,7 +285,7 @@ Partial Public Class D3350
         NewState = Convert.ToByte(Mid(CntlRegRead.Text, 3, 2), 16)
         ' The register is written only when the stop bit (value 4) differs from the board's last
         ' reported state. This does not depend on CheckUpdateEN.
-        If (PrevState And 4) <> (NewState And 4) Then
+        If (PrevState And cap_meas_stop) <> (NewState And cap_meas_stop) Then
             WriteStopButton_Click(WriteStopButton, New System.EventArgs())
         End If
     End Sub
@@ -361,12 +361,12 @@ Partial Public Class D3350
     Private Sub Update_CntlReg()
         Dim new_bin As Integer
         If CheckGPIEn.Checked Then
-            new_bin = 2
+            new_bin = GPI_en
         Else : new_bin = 0
         End If
-        If CheckStartCAPESR.Checked Then new_bin = new_bin + 1
-        If CheckCAPScale.Checked Then new_bin = new_bin + 8
-        If CheckCAPStop.Checked Then new_bin = new_bin + 4
+        If CheckStartCAPESR.Checked Then new_bin = new_bin + strt_capesr
+        If CheckCAPScale.Checked Then new_bin = new_bin + cap_scale_small
+        If CheckCAPStop.Checked Then new_bin = new_bin + cap_meas_stop
         Dim new_hex As String
         ' The four bits sum to at most 15, so a single hex digit always follows "000". GPI enabled
         ' with the scale bit gives 10, written "000A".

@@ -305,7 +305,7 @@ Partial Public Class D3350
 
             ' Bit 11 Power Failed
             '---------------
-            If (chrByte And &H8) = &H8 Then
+            If (chrByte And pfo) = pfo Then
                 LabelPFO.Text = "Power Failed (1)"
                 LabelPFO.BackColor = Color.LightCoral
             Else
@@ -315,7 +315,7 @@ Partial Public Class D3350
 
             ' Bit 9 CI Mode 
             '---------------
-            If (chrByte And &H2) = &H2 Then
+            If (chrByte And ci) = ci Then
                 LabelCI.Text = "CI Mode (1)"
                 LabelCI.BackColor = Color.PaleGreen
             Else
@@ -325,7 +325,7 @@ Partial Public Class D3350
 
             ' Bit 8 Disabled 
             '---------------
-            If (chrByte And &H1) = &H1 Then
+            If (chrByte And dis) = dis Then
                 LabelDis.Text = "Disabled (1)"
                 LabelDis.BackColor = Color.LightCoral
             Else
@@ -339,7 +339,7 @@ Partial Public Class D3350
 
             ' Bit 7 Current Balancing Mode
             '-------------------
-            If (chrByte And &H80) = &H80 Then
+            If (chrByte And bal) = bal Then
                 LabelBal.Text = "Balancing (1)"
                 LabelBal.BackColor = Color.LightCoral
             Else
@@ -349,7 +349,7 @@ Partial Public Class D3350
 
             ' Bit 6 Current shunting
             '-------------------
-            If (chrByte And &H40) = &H40 Then
+            If (chrByte And shnt) = shnt Then
                 LabelShnt.Text = "Shunting (1)"
                 LabelShnt.BackColor = Color.LightCoral
             Else
@@ -359,7 +359,7 @@ Partial Public Class D3350
 
             ' Bit 5 CAP PGood
             '----------------
-            If (chrByte And &H20) = &H20 Then
+            If (chrByte And cappg) = cappg Then
                 LabelCAPPG.Text = "CAP PGood (1)"
                 LabelCAPPG.BackColor = Color.PaleGreen
             Else
@@ -369,7 +369,7 @@ Partial Public Class D3350
 
             ' Bit 4 Input CL
             '----------------
-            If (chrByte And &H10) = &H10 Then
+            If (chrByte And inpt_ilim) = inpt_ilim Then
                 LabelInputIlim.Text = "Input CL (1)"
                 LabelInputIlim.BackColor = Color.LightCoral
             Else
@@ -379,7 +379,7 @@ Partial Public Class D3350
 
             ' Bit 3 UVLO 
             '----------------
-            If (chrByte And &H8) = &H8 Then
+            If (chrByte And uvlo) = uvlo Then
                 LabelUVLO.Text = "UVLO (1)"
                 LabelUVLO.BackColor = Color.LightCoral
             Else
@@ -389,7 +389,7 @@ Partial Public Class D3350
 
             ' Bit 2 CV Mode 
             '----------------
-            If (chrByte And &H4) = &H4 Then
+            If (chrByte And cv) = cv Then
                 LabelCV.Text = "CV Mode (1)"
                 LabelCV.BackColor = Color.LightCoral
             Else
@@ -399,7 +399,7 @@ Partial Public Class D3350
 
             ' Bit 1 Boost 
             '----------------
-            If (chrByte And &H2) = &H2 Then
+            If (chrByte And boost_on) = boost_on Then
                 LabelBoostOn.Text = "Boost (1)"
                 LabelBoostOn.BackColor = Color.PaleGreen
             Else
@@ -409,7 +409,7 @@ Partial Public Class D3350
 
             ' Bit 0 Buck 
             '----------------
-            If (chrByte And &H1) = &H1 Then
+            If (chrByte And buck_on) = buck_on Then
                 LabelBuckOn.Text = "Buck (1)"
                 LabelBuckOn.BackColor = Color.PaleGreen
             Else
@@ -448,7 +448,7 @@ Partial Public Class D3350
 
             ' Bit 9 Power returned
             '-----------------
-            If (chrByte And &H2) = &H2 Then
+            If (chrByte And power_returned) = power_returned Then
                 LabelPowerReturned.Text = "Power RTNed (1)"
                 LabelPowerReturned.BackColor = Color.PaleGreen
                 If CheckMPowerReturned.BackColor = Color.PaleGreen Then SMBALERTMonitor = True
@@ -459,7 +459,7 @@ Partial Public Class D3350
 
             ' Bit 8 power failed
             '-----------------
-            If (chrByte And &H1) = &H1 Then
+            If (chrByte And power_failed) = power_failed Then
                 LabelPowerFailed.Text = "Power Failed (1)"
                 LabelPowerFailed.BackColor = Color.LightCoral
                 If CheckMPowerFailed.BackColor = Color.PaleGreen Then SMBALERTMonitor = True
@@ -474,7 +474,7 @@ Partial Public Class D3350
 
             ' Bit 7 Low esr quality
             '-----------------
-            If (chrByte And &H80) = &H80 Then
+            If (chrByte And esr_low_qor) = esr_low_qor Then
                 LabelESRLowQor.Text = "ESR Low Qual (1)"
                 LabelESRLowQor.BackColor = Color.LightCoral
                 If CheckMESRLowQ.BackColor = Color.PaleGreen Then SMBALERTMonitor = True
@@ -485,7 +485,7 @@ Partial Public Class D3350
 
             ' Bit 6 esr Failed
             '-----------------
-            If (chrByte And &H40) = &H40 Then
+            If (chrByte And esr_failed) = esr_failed Then
                 LabelESRFailed.Text = "ESR Failed (1)"
                 LabelESRFailed.BackColor = Color.LightCoral
                 ' LabelMeasuring is written by several bits in the order ESR Failed, CAP Failed,
@@ -502,7 +502,7 @@ Partial Public Class D3350
 
             ' Bit 5 cap failed
             '-----------------
-            If (chrByte And &H20) = &H20 Then
+            If (chrByte And cap_failed) = cap_failed Then
                 LabelCAPFailed.Text = "CAP Failed (1)"
                 LabelCAPFailed.BackColor = Color.LightCoral
                 LabelMeasuring.Visible = True
@@ -523,7 +523,7 @@ Partial Public Class D3350
                     CntlByte = Convert.ToByte(CntlRegRead.Text, 16)
                     ' Only bit 2 is compared. When it already matches, nothing is copied and
                     ' CntlRegRead keeps its PaleGoldenrod colour.
-                    If (chrMask And &H4) <> (CntlByte And &H4) Then
+                    If (chrMask And cap_meas_stop) <> (CntlByte And cap_meas_stop) Then
                         CntlRegWrite.Text = CntlRegRead.Text
                         UpdateCntlRegButtons()
                         CntlRegWrite.BackColor = Color.LightGray
@@ -538,7 +538,7 @@ Partial Public Class D3350
 
             ' Bit 4 esr Done
             '-----------------
-            If (chrByte And &H10) = &H10 Then
+            If (chrByte And esr_done) = esr_done Then
                 LabelESRDone.Text = "ESR Done (1)"
                 LabelESRDone.BackColor = Color.PaleGreen
                 If CheckMESRDone.BackColor = Color.PaleGreen Then SMBALERTMonitor = True
@@ -549,13 +549,13 @@ Partial Public Class D3350
 
             ' Bit 3 cap Done
             '-----------------
-            If (chrByte And &H8) = &H8 Then
+            If (chrByte And cap_done) = cap_done Then
                 LabelCAPDone.Text = "CAP Done (1)"
                 LabelCAPDone.BackColor = Color.PaleGreen
 
                 ' "Meas Done" is shown only when neither Active (bit 0) nor ESR Failed (bit 6) is
                 ' set.
-                If (chrByte And &H1) <> &H1 And (chrByte And &H40) <> &H40 Then
+                If (chrByte And active) <> active And (chrByte And esr_failed) <> esr_failed Then
                     LabelMeasuring.Visible = True
                     LabelMeasuring.BackColor = Color.PaleGreen
                     LabelMeasuring.Text = "Meas Done"
@@ -570,7 +570,7 @@ Partial Public Class D3350
 
             ' Bit 2 Pending meas
             '------------------
-            If (chrByte And &H4) = &H4 Then
+            If (chrByte And pending) = pending Then
                 LabelPending.Text = "Pending Meas (1)"
                 LabelPending.BackColor = Color.LightCoral
                 LabelMeasuring.Visible = True
@@ -586,7 +586,7 @@ Partial Public Class D3350
 
             ' Bit 1 Scheduled meas
             '---------------------
-            If (chrByte And &H2) = &H2 Then
+            If (chrByte And scheduled) = scheduled Then
                 LabelScheduled.Text = "Scheduled M. (1)"
                 LabelScheduled.BackColor = Color.LightCoral
                 If CheckMScheduled.BackColor = Color.PaleGreen Then SMBALERTMonitor = True
@@ -597,7 +597,7 @@ Partial Public Class D3350
 
             ' Bit 0 Active meas
             '----------------
-            If (chrByte And &H1) = &H1 Then
+            If (chrByte And active) = active Then
                 LabelActive.Text = "Active Meas (1)"
                 LabelActive.BackColor = Color.PaleGreen
                 LabelMeasuring.Visible = True
