@@ -582,11 +582,7 @@ Partial Public Class D3350
             WriteStopButton_Click(WriteStopButton, New System.EventArgs)
         End If
     End Sub
-    ''' <summary>
-    ''' The name differs from the box it serves. The Handles clause ties it to CheckMIINOC, bit
-    ''' &amp;H04 of the first byte.
-    ''' </summary>
-    Private Sub CheckMICOC_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckMIINOC.CheckedChanged
+    Private Sub CheckMIINOC_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckMIINOC.CheckedChanged
         If CheckMIINOC.Checked = True Then
             CheckMIINOC.Text = "1"
         Else

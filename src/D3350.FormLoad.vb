@@ -108,49 +108,49 @@ Partial Public Class D3350
         DTempCold = LoadData.DTempCold
         DTempHot = LoadData.DTempHot
     End Sub
-    Public Sub StoreCurrentResistorValues(ByVal SaveArray As LTC3350PersistentData)
-        SaveArray.RupVPFI = RupVPFI
-        SaveArray.RloVPFI = RloVPFI
-        SaveArray.RupVCAP = RupVCAP
-        SaveArray.RloVCAP = RloVCAP
-        SaveArray.RupCAP1 = RupCAP1
-        SaveArray.RloCAP1 = RloCAP1
-        SaveArray.RupVOUT = RupVOUT
-        SaveArray.RloVOUT = RloVOUT
-        SaveArray.REXT = REXT
-        SaveArray.RBal = RBal
-        SaveArray.RITST = RITST
-        SaveArray.RSNSC = RSNSC
-        SaveArray.RSNSI = RSNSI
-        SaveArray.RT = RT
-        SaveArray.RupVPFItrnc = RupVPFItrnc
-        SaveArray.RloVPFItrnc = RloVPFItrnc
-        SaveArray.RupVCAPtrnc = RupVCAPtrnc
-        SaveArray.RloVCAPtrnc = RloVCAPtrnc
-        SaveArray.RupVOUTtrnc = RupVOUTtrnc
-        SaveArray.RloVOUTtrnc = RloVOUTtrnc
+    Public Sub StoreCurrentResistorValues(ByVal SaveData As LTC3350PersistentData)
+        SaveData.RupVPFI = RupVPFI
+        SaveData.RloVPFI = RloVPFI
+        SaveData.RupVCAP = RupVCAP
+        SaveData.RloVCAP = RloVCAP
+        SaveData.RupCAP1 = RupCAP1
+        SaveData.RloCAP1 = RloCAP1
+        SaveData.RupVOUT = RupVOUT
+        SaveData.RloVOUT = RloVOUT
+        SaveData.REXT = REXT
+        SaveData.RBal = RBal
+        SaveData.RITST = RITST
+        SaveData.RSNSC = RSNSC
+        SaveData.RSNSI = RSNSI
+        SaveData.RT = RT
+        SaveData.RupVPFItrnc = RupVPFItrnc
+        SaveData.RloVPFItrnc = RloVPFItrnc
+        SaveData.RupVCAPtrnc = RupVCAPtrnc
+        SaveData.RloVCAPtrnc = RloVCAPtrnc
+        SaveData.RupVOUTtrnc = RupVOUTtrnc
+        SaveData.RloVOUTtrnc = RloVOUTtrnc
     End Sub
-    Public Sub StoreCurrentSelectLevels(ByVal SaveArray As LTC3350PersistentData)
-        SaveArray.CAPScaleSmall = CAPScaleSmall
-        SaveArray.VINUV = VINUV
-        SaveArray.VINOV = VINOV
-        SaveArray.VOUTUV = VOUTUV
-        SaveArray.VOUTOV = VOUTOV
-        SaveArray.IINOC = IINOC
-        SaveArray.VCAPFB = VCAPFB
-        SaveArray.VCAPUV = VCAPUV
-        SaveArray.VCAPOV = VCAPOV
-        SaveArray.ICHRGUC = ICHRGUC
-        SaveArray.VSHUNT = VSHUNT
-        SaveArray.CAPESRPer = CAPESRPer
-        SaveArray.ESRHi = ESRHi
-        SaveArray.CAPLo = CAPLo
-        SaveArray.CAPUV = CAPUV
-        SaveArray.CAPOV = CAPOV
-        SaveArray.GPIUV = GPIUV
-        SaveArray.GPIOV = GPIOV
-        SaveArray.DTempCold = DTempCold
-        SaveArray.DTempHot = DTempHot
+    Public Sub StoreCurrentSelectLevels(ByVal SaveData As LTC3350PersistentData)
+        SaveData.CAPScaleSmall = CAPScaleSmall
+        SaveData.VINUV = VINUV
+        SaveData.VINOV = VINOV
+        SaveData.VOUTUV = VOUTUV
+        SaveData.VOUTOV = VOUTOV
+        SaveData.IINOC = IINOC
+        SaveData.VCAPFB = VCAPFB
+        SaveData.VCAPUV = VCAPUV
+        SaveData.VCAPOV = VCAPOV
+        SaveData.ICHRGUC = ICHRGUC
+        SaveData.VSHUNT = VSHUNT
+        SaveData.CAPESRPer = CAPESRPer
+        SaveData.ESRHi = ESRHi
+        SaveData.CAPLo = CAPLo
+        SaveData.CAPUV = CAPUV
+        SaveData.CAPOV = CAPOV
+        SaveData.GPIUV = GPIUV
+        SaveData.GPIOV = GPIOV
+        SaveData.DTempCold = DTempCold
+        SaveData.DTempHot = DTempHot
     End Sub
 
 
@@ -460,7 +460,7 @@ Partial Public Class D3350
 
     Public Sub MainForm_UnLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         Dim WriteData As New LTC3350PersistentData
-        Dim FileStreamRead As New FileStream("LTC3350Data.dat", FileMode.OpenOrCreate)
+        Dim FileStreamWrite As New FileStream("LTC3350Data.dat", FileMode.OpenOrCreate)
         Dim BinaryFormatterWrite As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
         ' Save Persistent data for program Called after form is closed
         ' This subroutine saves persistent info for the program.
@@ -510,8 +510,8 @@ Partial Public Class D3350
         WriteData.DTempHot = DTempHot
 
 
-        BinaryFormatterWrite.Serialize(FileStreamRead, WriteData)
-        FileStreamRead.Close()
+        BinaryFormatterWrite.Serialize(FileStreamWrite, WriteData)
+        FileStreamWrite.Close()
         Timer1.Enabled = False
         DC590B.FTDIclose()
         InitDone = False

@@ -174,26 +174,24 @@ Partial Public Class D3350
         Dim ReadingFrac As Double
         Dim RsltTime As Double
 
-        Dim MinutesVal As Double
-        Dim HoursVal As Double
         Dim SecondsVal As Double
-        Dim MinutesStr As String
-        Dim HoursStr As String
+        Dim HoursVal As Double
+        Dim MinutesVal As Double
         Dim SecondsStr As String
+        Dim HoursStr As String
+        Dim MinutesStr As String
 
         If e.KeyCode = Keys.Enter And InitDone = True Then
             ESRTemp = CAPESRBox.Text
 
-            MinutesStr = Mid(ESRTemp, 8, 2)
-            If Double.TryParse(MinutesStr, MinutesVal) = False Then MinutesVal = 0
-            SecondsStr = Mid(ESRTemp, 5, 2)
+            SecondsStr = Mid(ESRTemp, 8, 2)
             If Double.TryParse(SecondsStr, SecondsVal) = False Then SecondsVal = 0
+            MinutesStr = Mid(ESRTemp, 5, 2)
+            If Double.TryParse(MinutesStr, MinutesVal) = False Then MinutesVal = 0
             HoursStr = Mid(ESRTemp, 1, 3)
             If Double.TryParse(HoursStr, HoursVal) = False Then HoursVal = 0
-            ' The field at characters 5-6 is weighted by 60 and the one at 8-9 by 1, whatever the
-            ' variable names say. A field that fails to parse counts as 0 rather than rejecting
-            ' the entry.
-            RsltTime = (HoursVal * 3600) + (SecondsVal * 60) + MinutesVal
+            ' A field that fails to parse counts as 0 rather than rejecting the entry.
+            RsltTime = (HoursVal * 3600) + (MinutesVal * 60) + SecondsVal
             ' The register counts in 10 s steps, so 65535 covers 655350 s, which is the 182h 2m
             ' 30s in the warning. Math.Round rounds halves to even: 5405 s gives code 540 and 5415
             ' s gives 542.
@@ -206,11 +204,11 @@ Partial Public Class D3350
                 ' back as 1 h, 30, 10.
                 ReadingFrac = RsltTime * 10.0
                 HoursVal = Math.Truncate(ReadingFrac / 3600.0)
-                SecondsVal = ReadingFrac - (HoursVal * 3600)
-                SecondsVal = Math.Truncate(SecondsVal / 60)
                 MinutesVal = ReadingFrac - (HoursVal * 3600)
-                MinutesVal = MinutesVal - (SecondsVal * 60)
-                MinutesVal = Math.Round(MinutesVal, 0)
+                MinutesVal = Math.Truncate(MinutesVal / 60)
+                SecondsVal = ReadingFrac - (HoursVal * 3600)
+                SecondsVal = SecondsVal - (MinutesVal * 60)
+                SecondsVal = Math.Round(SecondsVal, 0)
 
                 If HoursVal < 10 Then
                     HoursStr = "00" + Convert.ToString(HoursVal)
@@ -218,17 +216,17 @@ Partial Public Class D3350
                     HoursStr = "0" + Convert.ToString(HoursVal)
                 End If
 
-                If SecondsVal < 10 Then
-                    SecondsStr = "0" + Convert.ToString(SecondsVal)
-                Else : SecondsStr = Convert.ToString(SecondsVal)
-                End If
-
                 If MinutesVal < 10 Then
                     MinutesStr = "0" + Convert.ToString(MinutesVal)
                 Else : MinutesStr = Convert.ToString(MinutesVal)
                 End If
 
-                CAPESRBox.Text = HoursStr + SecondsStr + MinutesStr
+                If SecondsVal < 10 Then
+                    SecondsStr = "0" + Convert.ToString(SecondsVal)
+                Else : SecondsStr = Convert.ToString(SecondsVal)
+                End If
+
+                CAPESRBox.Text = HoursStr + MinutesStr + SecondsStr
 
 
                 If RsltTime > 4095 Then

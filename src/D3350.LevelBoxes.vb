@@ -188,11 +188,7 @@ Partial Public Class D3350
         If CheckUpdateEN.Checked Then WriteStopButton_Click(WriteStopButton, New System.EventArgs)
     End Sub
 
-    ''' <summary>
-    ''' The name differs from the others, but it handles CheckMPending and follows the same
-    ''' stage-then-write pattern.
-    ''' </summary>
-    Private Sub CheckPending_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckMPending.CheckedChanged
+    Private Sub CheckMPending_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckMPending.CheckedChanged
         If CheckMPending.Checked Then
             CheckMPending.Text = "1"
         Else

@@ -276,16 +276,16 @@ Partial Public Class D3350
         End If
         Update_CntlReg()
         CheckCAPStop.BackColor = Color.PaleGoldenrod
-        Dim PrevState As Byte
         Dim NewState As Byte
+        Dim PrevState As Byte
         ' CntlRegWrite now holds the value just built, and CntlRegRead holds the last value read
         ' from the board. Mid takes the low byte of the four hex digits. Both boxes must hold hex
         ' text, or Convert.ToByte throws.
-        PrevState = Convert.ToByte(Mid(CntlRegWrite.Text, 3, 2), 16)
-        NewState = Convert.ToByte(Mid(CntlRegRead.Text, 3, 2), 16)
+        NewState = Convert.ToByte(Mid(CntlRegWrite.Text, 3, 2), 16)
+        PrevState = Convert.ToByte(Mid(CntlRegRead.Text, 3, 2), 16)
         ' The register is written only when the stop bit (value 4) differs from the board's last
         ' reported state. This does not depend on CheckUpdateEN.
-        If (PrevState And cap_meas_stop) <> (NewState And cap_meas_stop) Then
+        If (NewState And cap_meas_stop) <> (PrevState And cap_meas_stop) Then
             WriteStopButton_Click(WriteStopButton, New System.EventArgs())
         End If
     End Sub

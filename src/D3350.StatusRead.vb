@@ -171,11 +171,11 @@ Partial Public Class D3350
 
                         SetNumCaps()
                         SetChrgStatus()
-                        SetMontatus()
+                        SetMonStatus()
                         SetAlarmStatus()
 
                         ' These tests compare against the exact label texts written by
-                        ' SetMontatus. Changing those strings there silently disables this branch
+                        ' SetMonStatus. Changing those strings there silently disables this branch
                         ' and the ESR test below.
                         If LabelActive.Text = "Active Meas (0)" Then
                             ' The measurement is pending but not yet active, so the monitor status
@@ -194,7 +194,7 @@ Partial Public Class D3350
                                     Else
                                         MonStatusRead = Mid(.strReadBuffer, 3, 2)
                                         MonStatusRead = MonStatusRead & Mid(.strReadBuffer, 1, 2)
-                                        SetMontatus()
+                                        SetMonStatus()
                                     End If
                                 Else
                                     ' If the read is unsuccessful then the response code should be "X"
@@ -210,7 +210,7 @@ Partial Public Class D3350
 
                             ElseIf NewCapMeasRunning Then
 
-                                ' NewCapMeasRunning is set by SetMontatus once an active
+                                ' NewCapMeasRunning is set by SetMonStatus once an active
                                 ' measurement starts with numeric MCAP values.
                                 SetMeasCap()
                                 CheckCharging()
@@ -234,7 +234,7 @@ Partial Public Class D3350
                         SetICHRG()
                         SetDTemp()
 
-                        ' Runs after SetMontatus so that SMBALERTMonitor reflects this read.
+                        ' Runs after SetMonStatus so that SMBALERTMonitor reflects this read.
                         ReadSMBAlert()
 
                     End If
@@ -256,21 +256,21 @@ Partial Public Class D3350
     ''' </summary>
     Private Sub SetNumCaps()
 
-        Dim Bit4 As String, chrByte As Byte
-        Bit4 = ""
+        Dim HexText As String, chrByte As Byte
+        HexText = ""
 
-        ' Bit4 ends as the last character examined. It is a sentinel or "" only when one was met,
+        ' HexText ends as the last character examined. It is a sentinel or "" only when one was met,
         ' since hex digits never include "N" or "X".
         For i As Integer = 1 To 4
-            Bit4 = Mid(NumCapsRead, i, 1)
-            If Bit4 = "N" Or Bit4 = "" Or Bit4 = "X" Then Exit For
+            HexText = Mid(NumCapsRead, i, 1)
+            If HexText = "N" Or HexText = "" Or HexText = "X" Then Exit For
         Next
 
-        If Bit4 <> "N" And Bit4 <> "" And Bit4 <> "X" Then
-            Bit4 = Mid(NumCapsRead, 3, 2)
+        If HexText <> "N" And HexText <> "" And HexText <> "X" Then
+            HexText = Mid(NumCapsRead, 3, 2)
             ' Any other non-hex character reaching here makes Convert.ToByte throw a
             ' FormatException.
-            chrByte = Convert.ToByte(Bit4, 16)
+            chrByte = Convert.ToByte(HexText, 16)
             chrByte = chrByte And &H3
             chrByte += 1
 
@@ -287,21 +287,21 @@ Partial Public Class D3350
     ''' </summary>
     Private Sub SetChrgStatus()
 
-        Dim Bit4 As String, chrByte As Byte
-        Bit4 = ""
+        Dim HexText As String, chrByte As Byte
+        HexText = ""
 
         For i As Integer = 1 To 4
-            Bit4 = Mid(ChrgStatusRead, i, 1)
-            If Bit4 = "N" Or Bit4 = "" Or Bit4 = "X" Then Exit For
+            HexText = Mid(ChrgStatusRead, i, 1)
+            If HexText = "N" Or HexText = "" Or HexText = "X" Then Exit For
         Next
 
-        If Bit4 <> "N" And Bit4 <> "" And Bit4 <> "X" Then
+        If HexText <> "N" And HexText <> "" And HexText <> "X" Then
             ChrgStatRead.Text = ChrgStatusRead
 
             ' For example, "0A21" gives a high byte of 0x0A: Power Failed (bit 11) and CI Mode
             ' (bit 9). Its low byte of 0x21 gives CAP PGood and Buck.
-            Bit4 = Mid(ChrgStatusRead, 1, 2)
-            chrByte = Convert.ToByte(Bit4, 16)
+            HexText = Mid(ChrgStatusRead, 1, 2)
+            chrByte = Convert.ToByte(HexText, 16)
 
             ' Bit 11 Power Failed
             '---------------
@@ -334,8 +334,8 @@ Partial Public Class D3350
             End If
 
             ' Read the Low byte second, Bit 0 - Bit 7
-            Bit4 = Mid(ChrgStatusRead, 3, 2)
-            chrByte = Convert.ToByte(Bit4, 16)
+            HexText = Mid(ChrgStatusRead, 3, 2)
+            chrByte = Convert.ToByte(HexText, 16)
 
             ' Bit 7 Current Balancing Mode
             '-------------------
@@ -425,26 +425,26 @@ Partial Public Class D3350
     ''' Decodes the monitor status like SetChrgStatus. It also drives LabelMeasuring, recomputes
     ''' SMBALERTMonitor, and captures the starting cap values.
     ''' </summary>
-    Private Sub SetMontatus()
+    Private Sub SetMonStatus()
 
-        Dim Bit4 As String, chrByte As Byte, CntlByte As Byte, chrMask As Byte
-        Dim CheckBit2 As Boolean
-        Bit4 = ""
-        CheckBit2 = False
+        Dim HexText As String, chrByte As Byte, CntlReadByte As Byte, CntlWriteByte As Byte
+        Dim MeasurementBitSet As Boolean
+        HexText = ""
+        MeasurementBitSet = False
 
         For i As Integer = 1 To 4
-            Bit4 = Mid(MonStatusRead, i, 1)
-            If Bit4 = "N" Or Bit4 = "" Or Bit4 = "X" Then Exit For
+            HexText = Mid(MonStatusRead, i, 1)
+            If HexText = "N" Or HexText = "" Or HexText = "X" Then Exit For
         Next
 
-        If Bit4 <> "N" And Bit4 <> "" And Bit4 <> "X" Then
+        If HexText <> "N" And HexText <> "" And HexText <> "X" Then
             MonStatRead.Text = MonStatusRead
 
             ' Rebuilt from scratch on every decode. A flag counts only when it is set and its
             ' CheckM control shows PaleGreen.
             SMBALERTMonitor = False
-            Bit4 = Mid(MonStatusRead, 1, 2)
-            chrByte = Convert.ToByte(Bit4, 16)
+            HexText = Mid(MonStatusRead, 1, 2)
+            chrByte = Convert.ToByte(HexText, 16)
 
             ' Bit 9 Power returned
             '-----------------
@@ -469,8 +469,8 @@ Partial Public Class D3350
             End If
 
             ' Read the Low byte second, Bit 0 - Bit 7
-            Bit4 = Mid(MonStatusRead, 3, 2)
-            chrByte = Convert.ToByte(Bit4, 16)
+            HexText = Mid(MonStatusRead, 3, 2)
+            chrByte = Convert.ToByte(HexText, 16)
 
             ' Bit 7 Low esr quality
             '-----------------
@@ -508,22 +508,22 @@ Partial Public Class D3350
                 LabelMeasuring.Visible = True
                 LabelMeasuring.BackColor = Color.LightCoral
                 LabelMeasuring.Text = "CAP Failed"
-                ' CheckBit2 becomes True only for bits 5, 3, 2 and 0. An ESR failure alone
+                ' MeasurementBitSet becomes True only for bits 5, 3, 2 and 0. An ESR failure alone
                 ' therefore ends with LabelMeasuring hidden at the end of this routine.
-                CheckBit2 = True
+                MeasurementBitSet = True
                 CntlRegRead.BackColor = Color.PaleGoldenrod
                 ' The checks below use CntlRegRead.Text as it stands after
                 ' ReadSelectedButton_Click returns.
                 ReadSelectedButton_Click(ReadSelectedButton, New System.EventArgs())
 
-                Bit4 = Mid(CntlRegRead.Text, 1, 1)
-                If Bit4 <> "N" And Bit4 <> "" And Bit4 <> "X" Then
+                HexText = Mid(CntlRegRead.Text, 1, 1)
+                If HexText <> "N" And HexText <> "" And HexText <> "X" Then
                     ' CntlRegWrite.Text must be hex here or Convert.ToByte throws.
-                    chrMask = Convert.ToByte(CntlRegWrite.Text, 16)
-                    CntlByte = Convert.ToByte(CntlRegRead.Text, 16)
+                    CntlWriteByte = Convert.ToByte(CntlRegWrite.Text, 16)
+                    CntlReadByte = Convert.ToByte(CntlRegRead.Text, 16)
                     ' Only bit 2 is compared. When it already matches, nothing is copied and
                     ' CntlRegRead keeps its PaleGoldenrod colour.
-                    If (chrMask And cap_meas_stop) <> (CntlByte And cap_meas_stop) Then
+                    If (CntlWriteByte And cap_meas_stop) <> (CntlReadByte And cap_meas_stop) Then
                         CntlRegWrite.Text = CntlRegRead.Text
                         UpdateCntlRegButtons()
                         CntlRegWrite.BackColor = Color.LightGray
@@ -561,7 +561,7 @@ Partial Public Class D3350
                     LabelMeasuring.Text = "Meas Done"
                 End If
 
-                CheckBit2 = True
+                MeasurementBitSet = True
                 If CheckMCAPDone.BackColor = Color.PaleGreen Then SMBALERTMonitor = True
             Else
                 LabelCAPDone.Text = "CAP Done (0)"
@@ -577,7 +577,7 @@ Partial Public Class D3350
                 LabelMeasuring.BackColor = Color.LightCoral
                 LabelMeasuring.Text = "Pending"
 
-                CheckBit2 = True
+                MeasurementBitSet = True
                 If CheckMPending.BackColor = Color.PaleGreen Then SMBALERTMonitor = True
             Else
                 LabelPending.Text = "Pending Meas (0)"
@@ -607,8 +607,8 @@ Partial Public Class D3350
                 ' already recorded or CheckCharger is set.
                 If Not NewCapMeasRunning And Not CheckCharger Then
                     ' Read the actual measurements when going to Active cap reading.
-                    Bit4 = Mid(MCAP1.Text, 1, 1)
-                    If Bit4 <> "N" And Bit4 <> "" And Bit4 <> "X" And MCAP1.Text <> "--" And MCAP2.Text <> "--" And MCAP3.Text <> "--" And MCAP4.Text <> "--" Then
+                    HexText = Mid(MCAP1.Text, 1, 1)
+                    If HexText <> "N" And HexText <> "" And HexText <> "X" And MCAP1.Text <> "--" And MCAP2.Text <> "--" And MCAP3.Text <> "--" And MCAP4.Text <> "--" Then
                         StartCAP1Meas = Convert.ToDouble(MCAP1.Text)
                         StartCAP2Meas = Convert.ToDouble(MCAP2.Text)
                         StartCAP3Meas = Convert.ToDouble(MCAP3.Text)
@@ -623,7 +623,7 @@ Partial Public Class D3350
                         StartCAP4Meas = 0
                     End If
                 End If
-                CheckBit2 = True
+                MeasurementBitSet = True
                 If CheckMActive.BackColor = Color.PaleGreen Then SMBALERTMonitor = True
             Else
                 LabelActive.Text = "Active Meas (0)"
@@ -632,7 +632,7 @@ Partial Public Class D3350
 
             ' None of the measurement bits is set, so any text left by ESR Failed is hidden as
             ' well.
-            If Not CheckBit2 Then
+            If Not MeasurementBitSet Then
                 LabelMeasuring.Visible = False
                 LabelMeasuring.Text = "--"
             End If
