@@ -159,14 +159,13 @@ Partial Public Class D3350
         Try
             Dim Stat As String
             Dim RegAddress As Integer
-            Dim DidItOpen As DialogResult
             Dim IniA As Byte
             Dim IniB As Byte
 
 
             Stat = DC590B.FTDIopenbyname("USB SERIAL CONTROLLER")
             If Stat = "Open failed" Then
-                DidItOpen = MessageBox.Show("LTC3350 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show("LTC3350 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
 
             InitDone = True
@@ -182,13 +181,13 @@ Partial Public Class D3350
                     IniB = Convert.ToByte(Strings.Right(DC590B.strReadBuffer, 2), 16)
                 End If
 
-                IniB = IniB Or &H40S      'set bit 6 on port b to enable translator on Linduino DC590 interface
+                IniB = IniB Or &H40      'set bit 6 on port b to enable translator on Linduino DC590 interface
 
-                If (IniA < 16S And IniB < 16S) Then
+                If (IniA < 16 And IniB < 16) Then
                     DC590B.FTDIsend("sSC0S0" & Hex(IniA) & "S0" & Hex(IniB) & "p")      ' Set I/O but keep as inputs
-                ElseIf (IniA < 16S) Then
+                ElseIf (IniA < 16) Then
                     DC590B.FTDIsend("sSC0S0" & Hex(IniA) & "S" & Hex(IniB) & "p")
-                ElseIf (IniB < 16S) Then
+                ElseIf (IniB < 16) Then
                     DC590B.FTDIsend("sSC0S" & Hex(IniA) & "S0" & Hex(IniB) & "p")      ' Set I/O but keep as inputs
                 Else
                     DC590B.FTDIsend("sSC0S" & Hex(IniA) & "S" & Hex(IniB) & "p")      ' Set I/O but keep as inputs
@@ -283,9 +282,7 @@ Partial Public Class D3350
         If InitDone Then
             DC590B.FTDIsend("sS" & Write3350Addr & "S" & SubAddress & "sS" & Read3350Addr & "QRp")
         Else
-            Data = "X"
-            RetVal = Data
-            Return RetVal
+            Return "X"
         End If
 
         RetVal = DC590B.FTDIreceive(4)
@@ -301,8 +298,7 @@ Partial Public Class D3350
             Data = "X"
         End If
 
-        RetVal = Data
-        Return RetVal
+        Return Data
     End Function
 
     Private Sub Updateknobs()

@@ -16,7 +16,6 @@ Partial Public Class D3350
         Dim RBalMax As Double
         Dim REXTMax As Double
         Dim ITTotal As Double
-        Dim CAP1Current As Double
 
         ' These checks run on every key, before the Enter test, because RITST and RT divide the
         ' totals below. A zero in either stops the handler with a warning.
@@ -83,8 +82,6 @@ Partial Public Class D3350
             CAPRead.Text = MeasCapRead
             ' Convert.ToInt32 with base 16 throws if MeasCapRead is not valid hex.
             ReadVal = Convert.ToInt32(MeasCapRead, 16)
-
-            CAP1Current = Convert.ToDouble(RT)
 
             If Single.TryParse(CAPLOBox.Text, CAPScaleNew) Then
                 If CAPScaleNew >= 0 And CAPScaleNew <= CAPTemp Then

@@ -7,7 +7,6 @@ Partial Public Class D3350
     Private Sub SetICHRG()
         Dim ICHRG As Double
         Dim hexval As Integer
-        Dim RSNSCDBL As Double
         Dim ichrgtemp As String = ""
         Dim Cnt As Integer = 1
         ' The scan stops at the first "N" or "X", or at the end of the string. Afterwards
@@ -25,13 +24,12 @@ Partial Public Class D3350
 
             hexval = ConvertTwosCompliment(MeasICHRGRead)
             ICHRGREAD.Text = MeasICHRGRead
-            RSNSCDBL = Convert.ToDouble(RSNSC)
             ' A zero or negative sense resistor shows "/0" instead of dividing by it.
-            If RSNSCDBL > 0 Then
+            If RSNSC > 0 Then
                 ' Current is IINICHRGMult * 1000 * code / RSNSC, and the code is signed, so the
                 ' result can be negative.
                 ICHRG = IINICHRGMult * 1000
-                ICHRG = ICHRG * hexval / RSNSCDBL
+                ICHRG = ICHRG * hexval / RSNSC
                 MICHRG.Text = Format(ICHRG, "0.000")
             Else
                 MICHRG.Text = "/0"
@@ -54,7 +52,6 @@ Partial Public Class D3350
             CNT += 1
         Next i
         If dtemptemp <> "N" And dtemptemp <> "" And dtemptemp <> "X" Then
-            dtemptemp = MeasDTempRead
             DTempREAD.Text = MeasDTempRead
             ' Unlike the charge current, the temperature code is parsed as plain unsigned hex, so
             ' a four-digit reading gives 0 to 65535.

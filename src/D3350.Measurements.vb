@@ -211,12 +211,12 @@ Partial Public Class D3350
             End If
             'Remove Sign Bit from High Byte
             ReadByte1 = ReadByte1 And ADHighValue
-            ReadValue = Convert.ToInt32(ReadByte1)
+            ReadValue = ReadByte1
             'Move values to high byte
             ReadValue = ReadValue * 256
             'Add remaining 2 low bytes
             ReadByte2 = Convert.ToByte(Mid(ValueRead, 3, 2), 16)
-            ReadValue = ReadValue + Convert.ToInt32(ReadByte2)
+            ReadValue = ReadValue + ReadByte2
             'Convert based on Sign Bit
             If SignBit Then 'Signed - Subtract off 0x8000 (32768)
                 ' Clearing bit 15 and then subtracting 32768 gives that bit a weight of -32768.
@@ -242,7 +242,6 @@ Partial Public Class D3350
         Dim BalCurrent As Double
         Dim ExtCurrent As Double
         Dim InternalCurrent As Double
-        Dim TempCurrent As Double
 
         Dim V1Colon As Double
         Dim VTotalColon As Double
@@ -275,7 +274,6 @@ Partial Public Class D3350
             Exit Sub
         End If
 
-        TempCapRead = MeasCapRead
         ESRCurrent = 0
         BalCurrent = 0
         ExtCurrent = 0
@@ -355,16 +353,15 @@ Partial Public Class D3350
         CAPRead.Text = MeasCapRead
         ' Parsed as unsigned hex, unlike the voltages: "FFFF" gives 65535, not -1.
         MeasCAPCounts = Convert.ToInt32(MeasCapRead, 16)
-        TempCurrent = Convert.ToDouble(RT)
         If (RloCAP1 > 0 And RupCAP1 > 0) And InternalCurrent > 2 * ReadEXTCurrent + 1 Then
             ' Since InternalCurrent = StartCAP1Meas*(1+RupCAP1/RloCAP1), the Log argument reduces
             ' to 1-0.2/StartCAP1Meas. That argument is positive only when StartCAP1Meas is above
             ' 0.2. Example: 0.6 gives -Log(2/3) ≈ 0.405.
             MeasCurCAP = -Log(1 - (0.2 / InternalCurrent) * (1 + (RupCAP1 / RloCAP1)))
-            MeasAVGCAP = (MeasCAPCounts * ZSCAPLSB * TempCurrent * 1000) / (MeasCurCAP * TestCurrent)
+            MeasAVGCAP = (MeasCAPCounts * ZSCAPLSB * RT * 1000) / (MeasCurCAP * TestCurrent)
         ElseIf CapMeasTime > 0 Then
             ' If neither formula applies, MeasAVGCAP stays 0 and shows as 0.000.
-            MeasAVGCAP = (MeasCAPCounts * ZSCAPLSB * TempCurrent * CapMeasTime) / 0.2
+            MeasAVGCAP = (MeasCAPCounts * ZSCAPLSB * RT * CapMeasTime) / 0.2
         End If
         ' The button's BackColor is the unit toggle; LightCoral selects the mF display.
         If CheckCAPScale.BackColor = Color.LightCoral Then
@@ -532,7 +529,6 @@ Partial Public Class D3350
             MESR.Text = "--"
             Exit Sub
         End If
-        TempESRCRead = MeasESRRead
         ESRRead.Text = MeasESRRead
         If (RloCAP1 > 0 And RupCAP1 > 0) Then
             Divider = RloCAP1 / (RloCAP1 + RupCAP1)
@@ -770,7 +766,6 @@ Partial Public Class D3350
     Private Sub SetIIN()
         Dim IINCounts As Integer
         Dim MIINValue As Double
-        Dim SNSRVIN As Double
         Dim TempIINRead As String = ""
         Dim I As Integer
         'Make sure Meas IIN Read Was Successful (No Hex Values)
@@ -789,11 +784,10 @@ Partial Public Class D3350
         End If
         IINCounts = ConvertTwosCompliment(MeasIINRead)
         IINREAD.Text = MeasIINRead
-        SNSRVIN = Convert.ToDouble(RSNSI)
         ' A zero or negative RSNSI skips the division and shows "/0".
-        If SNSRVIN > 0 Then
+        If RSNSI > 0 Then
             MIINValue = IINICHRGMult * 1000
-            MIINValue = (MIINValue * IINCounts) / SNSRVIN
+            MIINValue = (MIINValue * IINCounts) / RSNSI
             MIIN.Text = Format(MIINValue, "0.000")
         Else
             'Display infinity (sychrony demo tool won't let us change to 8)

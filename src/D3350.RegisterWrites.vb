@@ -213,8 +213,6 @@ Partial Public Class D3350
     ''' in that colour is read back. LightGray marks it done.
     ''' </summary>
     Private Sub WriteStopButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WriteStopButton.Click
-        Dim WriteMeasCap As Boolean
-        WriteMeasCap = False
         WriteBusy = True
 
         If CAlarmWrite.BackColor = Color.PaleGoldenrod Then WriteRegister(clr_alarms, CAlarmWrite.Text)
@@ -231,9 +229,6 @@ Partial Public Class D3350
         ' Gives the board 500 ms before the readback.
         System.Threading.Thread.Sleep(500)
         ReadSelectedButton_Click(ReadSelectedButton, New System.EventArgs())
-
-        Dim RegAddress As String
-        RegAddress = Strings.Left(DC590B.strReadBuffer, 1)
 
         If CAlarmWrite.BackColor = Color.PaleGoldenrod Then
             CAlarmWrite.Text = CAlarmRead.Text

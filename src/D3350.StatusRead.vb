@@ -13,7 +13,6 @@ Partial Public Class D3350
             '* Read Status Registers
             '******************
             Dim strErr As String
-            Dim strAddr As String, Bit4 As String
 
             ' Read the number of caps.
             '-------------------------
