@@ -1,18 +1,9 @@
 Partial Public Class D3350
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' WithEvents ties any Handles clauses to whatever instance this field holds. Assigning a new
-    ''' control at run time moves the handlers to it, and assigning Nothing detaches them.
-    ''' </summary>
     Public WithEvents cmdQSView As System.Windows.Forms.Button
     Public WithEvents Logo As System.Windows.Forms.PictureBox
     Public WithEvents Label15 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Public fields can be read and written from outside this assembly. Renaming one of these text
-    ''' boxes or changing its type can break callers beyond this form, while the Friend controls are
-    ''' only visible inside the assembly.
-    ''' </summary>
     Public WithEvents CAPRead As System.Windows.Forms.TextBox
     Public WithEvents MCAP As System.Windows.Forms.TextBox
     Public WithEvents Label73 As System.Windows.Forms.Label
@@ -53,11 +44,6 @@ Partial Public Class D3350
     Public WithEvents ESRRead As System.Windows.Forms.TextBox
     Public WithEvents MESR As System.Windows.Forms.TextBox
     Public WithEvents Label2 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Dim at class level makes these tab fields Private, unlike the Public and Friend controls
-    ''' around them. Only code inside this class can reach them, so any access from elsewhere has to
-    ''' go through members of the class.
-    ''' </summary>
     Dim WithEvents superTabControl4 As DevComponents.DotNetBar.SuperTabControl
     Dim WithEvents superTabControlPanel15 As DevComponents.DotNetBar.SuperTabControlPanel
     Dim WithEvents superTabItem15 As DevComponents.DotNetBar.SuperTabItem
@@ -71,17 +57,8 @@ Partial Public Class D3350
     Public WithEvents Label1 As System.Windows.Forms.Label
 
 #Region "GUI"
-    ''' <summary>
-    ''' Public, unlike the Friend labels, so code outside this assembly can reach this box.
-    ''' Narrowing it to Friend would stop any such caller from compiling.
-    ''' </summary>
     Public WithEvents ChrgStatRead As System.Windows.Forms.TextBox
     Public WithEvents Label7 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Each limit uses the same set of a value box, a write box and a read box. Renaming one member
-    ''' means renaming every Handles clause and designer reference to it in the other parts of this
-    ''' partial class as well.
-    ''' </summary>
     Public WithEvents DTempHotReadBox As System.Windows.Forms.TextBox
     Public WithEvents DTempHotWriteBox As System.Windows.Forms.TextBox
     Public WithEvents Label101 As System.Windows.Forms.Label
@@ -137,10 +114,6 @@ Partial Public Class D3350
     Public WithEvents ICHRGUCWriteBox As System.Windows.Forms.TextBox
     Public WithEvents ICHRGUCReadBox As System.Windows.Forms.TextBox
     Public WithEvents Label62 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' ICHRGUC carries a fourth box beyond the value, write and read boxes the other limits have,
-    ''' so code that walks the limits by that pattern must allow for it.
-    ''' </summary>
     Public WithEvents ICHRGUCValBox As System.Windows.Forms.TextBox
     Public WithEvents Label79 As System.Windows.Forms.Label
     Public WithEvents Label83 As System.Windows.Forms.Label

@@ -17,9 +17,6 @@ Partial Public Class D3350
     Private ClearCAlarmColors As Boolean = False
     Private NewCapMeasRunning As Boolean = False
 
-    ''' <summary>
-    ''' 336 * 10 ^ -6 evaluates to 0.000336.
-    ''' </summary>
     Public CapLSB As Double = 336.0 * 10 ^ -6 'LSB
     Public ZSCAPLSB As Double = 0.000056 'LSB
     Public ESRDivider As Double = 64.0

@@ -5,10 +5,6 @@ Partial Public Class D3350
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' This is a Windows Forms Timer, so Tick is raised on the UI thread and never runs at the same
-    ''' time as a button or check box handler on this form.
-    ''' </summary>
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Label97 As System.Windows.Forms.Label
     Friend WithEvents WriteStopButton As System.Windows.Forms.Button
@@ -59,26 +55,13 @@ Partial Public Class D3350
     Friend WithEvents Label63 As System.Windows.Forms.Label
     Friend WithEvents Label66 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' Register sub-addresses are kept as two hex digits with no "&amp;H" prefix, unlike
-    ''' Write3350Addr and Read3350Addr. The two kinds of string must not be swapped where one format
-    ''' is expected.
-    ''' </summary>
     Private Const clr_alarms As String = "00"
     Private Const msk_alarms As String = "01"
     Private Const msk_mon_status As String = "02"
     Private Const SubAddress3 As String = "03"
-    ''' <summary>
-    ''' The read address is the write address with bit 0 set (&amp;HC0 Or 1 = &amp;HC1). This is the
-    ''' usual I2C split of an 8-bit address into its write and read forms.
-    ''' </summary>
     Private Const GPIOWriteAddr As String = "C0"
     Private Const GPIOReadAddr As String = "C1"
 
-    ''' <summary>
-    ''' These masks pick B6 and B3 of one GPIO byte and do not overlap, so both can be set or tested
-    ''' in the same value.
-    ''' </summary>
     Private Const GPIO1DirMask As Byte = &H40 ' B6
     Private Const GPIO1StatusMask As Byte = &H8 'B3
     Private Const cap_esr_per As String = "04"
@@ -121,11 +104,7 @@ Partial Public Class D3350
     Private Const meas_dtemp As String = "2A"
 
 
-    ''' <summary>
-    ''' The alarm bits come in two bytes whose positions overlap. &amp;H80 is cap_lo here and
-    ''' vcap_ov in the next group, so a mask only means something when tested against the byte it
-    ''' belongs to.
-    ''' </summary>
+    ' Alarm bits, high byte (alarm_reg, msk_alarms, clr_alarms)
     Private Const cap_lo As Byte = &H80 'B7
     Private Const esr_hi As Byte = &H40 'B6
     Private Const dtemp_hot As Byte = &H20 'B5
@@ -135,10 +114,7 @@ Partial Public Class D3350
     Private Const vout_ov As Byte = &H2 'B1
     Private Const vout_uv As Byte = &H1 'B0
 
-    ''' <summary>
-    ''' This is the second alarm byte and uses the same positions as the group above. cap_uv and
-    ''' vout_uv are both &amp;H1 and differ only in which byte they are applied to.
-    ''' </summary>
+    ' Alarm bits, low byte
     Private Const vcap_ov As Byte = &H80 'B7
     Private Const vcap_uv As Byte = &H40 'B6
     Private Const vin_ov As Byte = &H20 'B5
@@ -148,22 +124,18 @@ Partial Public Class D3350
     Private Const cap_ov As Byte = &H2 'B1
     Private Const cap_uv As Byte = &H1 'B0
 
-    ''' <summary>
-    ''' Only B3 to B0 of the control byte have names here. B7 to B4 carry no constant in this form.
-    ''' </summary>
+    ' Control register bits (ctl_reg)
     Private Const cap_scale_small As Byte = &H8 'B3
     Private Const cap_meas_stop As Byte = &H4 'B2
     Private Const GPI_en As Byte = &H2 'B1
     Private Const strt_capesr As Byte = &H1 'B0
 
-    ''' <summary>
-    ''' B2 has no name in this group, and pfo shares &amp;H8 with uvlo below. Each of these groups
-    ''' belongs to one status byte and must be tested only against it.
-    ''' </summary>
+    ' Charger status bits, high byte (chrg_status)
     Private Const pfo As Byte = &H8 'B3
     Private Const ci As Byte = &H2 'B1
     Private Const dis As Byte = &H1 'B0
 
+    ' Charger status bits, low byte
     Private Const bal As Byte = &H80 'B7
     Private Const shnt As Byte = &H40 'B6
     Private Const cappg As Byte = &H20 'B5
@@ -173,13 +145,11 @@ Partial Public Class D3350
     Private Const boost_on As Byte = &H2 'B1
     Private Const buck_on As Byte = &H1 'B0
 
-    ''' <summary>
-    ''' power_returned shares &amp;H2 with scheduled and boost_on, and power_failed shares &amp;H1
-    ''' with active and buck_on. Apply each mask only to the byte it was defined for.
-    ''' </summary>
+    ' Monitor status bits, high byte (mon_status, msk_mon_status)
     Private Const power_returned As Byte = &H2 'B1
     Private Const power_failed As Byte = &H1 'B0
 
+    ' Monitor status bits, low byte
     Private Const esr_low_qor As Byte = &H80 'B7
     Private Const esr_failed As Byte = &H40 'B6
     Private Const cap_failed As Byte = &H20 'B5
@@ -189,17 +159,8 @@ Partial Public Class D3350
     Private Const scheduled As Byte = &H2 'B1
     Private Const active As Byte = &H1 'B0
 
-    ''' <summary>
-    ''' These defaults are Single, which holds about seven significant digits. 13.2003 is kept, but
-    ''' further decimal places added here would be rounded away.
-    ''' </summary>
     Private Const VINUVdef As Single = 10.8003 'measured
     Private Const VINOVdef As Single = 13.2003 'measured
-    ''' <summary>
-    ''' This folds to 35.2 at compile time, and IINOCValdef is derived from that result. The divisor
-    ''' is the 0.01 named in the trailing comment, so a different value there means editing this
-    ''' expression.
-    ''' </summary>
     Private Const IINOCdef As Single = 0.352 / 0.01 'Rsns = 0.01
     ''' <summary>
     ''' IINOCValdef is IINOCdef divided by RSNSIdef: 35.2 / 16 = 2.2. Changing RSNSIdef or IINOCdef
@@ -208,10 +169,6 @@ Partial Public Class D3350
     Private Const IINOCValdef As Single = 2.2 'measured
     Private Const VOUTUVdef As Single = 5.4012 'measured
     Private Const VOUTOVdef As Single = 13.2003 'measured
-    ''' <summary>
-    ''' This is the same 1.2 as VCAPMaxFB and VOUTFB, but the three are separate constants, so
-    ''' editing one does not move the others.
-    ''' </summary>
     Private Const VCAPFBdef As Single = 1.2 'default
     ''' <summary>
     ''' VCAPdef is VCAPMaxFB * (1 + RupVCAPdef / RloVCAPdef): 1.2 * (1 + 866 / 118) = 1.2 * 8.339 =
@@ -229,10 +186,6 @@ Partial Public Class D3350
     Private Const ICHRGUCValdef As Single = 0.533 'measured
     Private Const VSHUNTdef As Single = 2.7057 'measured
     Private Const CAPESRPerdef As Single = 0
-    ''' <summary>
-    ''' The hex literal converts to 136.0 when stored in a Single. Unlike the decimal defaults
-    ''' around it, it must not be edited as if it read 88.
-    ''' </summary>
     Private Const ESRHidef As Single = &H88
     Private Const CAPLodef As Single = 0 'measured
     Private Const CAPUVdef As Single = 2.2501 'measured
@@ -246,11 +199,7 @@ Partial Public Class D3350
     Private Const RloVPFIdef As Single = 100.0!
     Private Const RupVCAPdef As Single = 866.0!
     Private Const RloVCAPdef As Single = 118.0!
-    ''' <summary>
-    ''' No real resistor can be negative, so -1 here and in RloCAP1def, REXTdef and RBaldef can
-    ''' never be mistaken for an entered value. Used directly in a divider ratio or a division, it
-    ''' gives a negative or meaningless result, so it has to be checked for before any such use.
-    ''' </summary>
+    ' -1 stands for an OPEN (unfitted) resistor, here and in RloCAP1def, REXTdef and RBaldef.
     Private Const RupCAP1def As Single = -1
     Private Const RloCAP1def As Single = -1
     Private Const RupVOUTdef As Single = 649
@@ -261,10 +210,6 @@ Partial Public Class D3350
     Private Const RSNSCdef As Single = 6
     Private Const RSNSIdef As Single = 16
     Private Const RTdef As Single = 71.5
-    ''' <summary>
-    ''' All eight tolerance defaults are 1. The CAP1 tolerances keep that value even though their
-    ''' resistor defaults are -1.
-    ''' </summary>
     Private Const RupVPFIdeftol As Single = 1
     Private Const RloVPFIdeftol As Single = 1
     Private Const RupVCAPdeftol As Single = 1
@@ -282,27 +227,14 @@ Partial Public Class D3350
     Private Const VOUTFB As Single = 1.2
     Private Const VCAPMaxFB As Single = 1.2
 
-    ''' <summary>
-    ''' VPFIMin and VOUTMin are both 4.4. The VCAP relation applied to the other defaults gives 1.17
-    ''' * (1 + 787 / 100) = 10.38 for VPFI and 1.2 * (1 + 649 / 162) = 6.01 for VOUT, both inside
-    ''' their ranges.
-    ''' </summary>
     Private Const VPFIMin As Single = 4.4
     Private Const VPFIMax As Single = 35
-    ''' <summary>
-    ''' VCAPMin equals VCAPMaxFB. With non-negative resistors the factor 1 + Rup / Rlo is never
-    ''' below 1, so no divider choice can put the VCAP target under the 1.2 feedback level.
-    ''' </summary>
     Private Const VCAPMin As Single = 1.2
     Private Const VCAPMax As Single = 100
     Private Const CAP1Min As Single = 0
     Private Const CAP1Max As Single = 5.5
     Private Const VOUTMin As Single = 4.4
     Private Const VOUTMax As Single = 100
-    ''' <summary>
-    ''' Every resistor default must stay inside its pair of limits. RITSTdef 121 lies in 100 to
-    ''' 1000000, RSNSIdef 16 and RSNSCdef 6 lie in 1 to 100, and RTdef 71.5 lies in 53.6 to 268.
-    ''' </summary>
     Private Const RITSTMin As Single = 100
     Private Const RITSTMax As Single = 1000000
     Private Const RSNSIMin As Single = 1
@@ -312,11 +244,6 @@ Partial Public Class D3350
     Private Const RTMin As Single = 53.6
     Private Const RTMax As Single = 268
 
-    ''' <summary>
-    ''' These Public Single fields start at 0 until assigned. Single division does not throw, so a
-    ''' ratio such as RupVPFI / RloVPFI taken before assignment yields NaN (0 / 0) instead of an
-    ''' error.
-    ''' </summary>
     Public RupVPFI As Single
     Public RloVPFI As Single
     Public RupVCAP As Single
@@ -349,10 +276,6 @@ Partial Public Class D3350
     Public CAP1Mult As Single
     Public VOUTMult As Single
 
-    ''' <summary>
-    ''' These thresholds also start at 0 until assigned. Nothing in their declarations ties them to
-    ''' the matching *def constants above.
-    ''' </summary>
     Public VINUV As Single
     Public VINOV As Single
     Public VOUTUV As Single
@@ -374,10 +297,6 @@ Partial Public Class D3350
     Public DTempHot As Single
     Public CAPScaleSmall As Boolean
 
-    ''' <summary>
-    ''' These fields are Double while the settings above are Single. Any expression mixing the two
-    ''' widens to Double, so results can differ in the low digits from an all-Single calculation.
-    ''' </summary>
     Public VCAPCurrent As Double
 
     ''' <summary>
@@ -413,17 +332,8 @@ Partial Public Class D3350
     Private MeasICHRGRead As String 'measure ICHRG
     Private MeasDTempRead As String 'measure die temperature
 
-    ''' <summary>
-    ''' The two masks cover all eight bits with no overlap: &amp;H7F keeps B6 to B0 and &amp;H80
-    ''' keeps B7. For a read of &amp;H85, And ADSign gives &amp;H80 and And ADHighValue gives
-    ''' &amp;H05.
-    ''' </summary>
     Private Const ADHighValue As Byte = &H7F 'B7:B0
     Private Const ADSign As Byte = &H80 'B7 0= Positive 
-    ''' <summary>
-    ''' These flags have no locking of their own. They only work as guards because everything that
-    ''' reads or writes them runs on the UI thread, which includes Timer1's Tick.
-    ''' </summary>
     Private WriteBusy As Boolean
     Private WriteNoStop As Boolean
     Private ReadBusy As Boolean

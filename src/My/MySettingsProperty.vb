@@ -1,8 +1,5 @@
 Namespace My
     
-    ''' <summary>
-    ''' HideModuleName lets callers write My.Settings without naming this module.
-    ''' </summary>
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
@@ -11,7 +8,6 @@ Namespace My
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
         Friend ReadOnly Property Settings() As Global.TellaLix.DemoBoards.DC1937A.My.MySettings
             Get
-                ' Every caller gets MySettings.Default rather than a new instance.
                 Return Global.TellaLix.DemoBoards.DC1937A.My.MySettings.Default
             End Get
         End Property
