@@ -342,9 +342,9 @@ Partial Public Class D3350
     Private Sub cmdApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdApply.Click
         ' An out-of-range divider pair has its text reverted to the last applied values before the
         ' parsing below, so those stored values stay unchanged.
-        errorcheckresrange1()
-        errorcheckresrange2()
-        errorcheckresrange3()
+        errorcheckresrangeVPFI()
+        errorcheckresrangeVCAP()
+        errorcheckresrangeVOUT()
 
         RupVPFI = Convert.ToSingle(RupVPFIval.Text)
         RloVPFI = Convert.ToSingle(RloVPFIval.Text)
@@ -403,15 +403,15 @@ Partial Public Class D3350
         VOUTMult = RupVOUT / RloVOUT + 1
 
         VPFIFallingBox.Text = Format(VPFIFallingFB * VPFIMult, "0.000")
-        VCAPMaxBox.Text = Format(1.2F * VCAPMult, "0.000")
-        VOUTBoostBox.Text = Format(1.2F * VOUTMult, "0.000")
+        VCAPMaxBox.Text = Format(VCAPMaxFB * VCAPMult, "0.000")
+        VOUTBoostBox.Text = Format(VOUTFB * VOUTMult, "0.000")
         ' Read back from the formatted text, so VCAPCurrent carries the same three decimals as the
         ' box.
         VCAPCurrent = Convert.ToDouble(VCAPMaxBox.Text)
 
         If RupCAP1 <> -1 And RloCAP1 <> -1 Then
             CAP1Mult = (RloCAP1 + RupCAP1) / RloCAP1
-            CAP1VDBox.Text = Format(1.2F * VCAPMult / CAP1Mult, "0.000")
+            CAP1VDBox.Text = Format(VCAPMaxFB * VCAPMult / CAP1Mult, "0.000")
         Else
             CAP1Mult = 1
             CAP1VDBox.Text = "CAP1"
@@ -426,9 +426,9 @@ Partial Public Class D3350
         RupVOUTsens.Text = Math.Round(RupVOUT / (RupVOUT + RloVOUT) * RupVOUTtrnc, 2)
         RloVOUTsens.Text = Math.Round(RupVOUT / (RupVOUT + RloVOUT) * RloVOUTtrnc, 2)
 
-        ICHRGval.Text = Math.Round(32 / RSNSC, 2)
+        ICHRGval.Text = Math.Round(SNSCRef / RSNSC, 2)
         IBoostval.Text = Math.Round(SNSBRef / RSNSC, 2)
-        IINval.Text = Math.Round(32 / RSNSI, 2)
+        IINval.Text = Math.Round(ISNSRef / RSNSI, 2)
         FOSCVal.Text = Math.Round(53500 / RT, 1)
 
         ' Runs after VCAPMult and CAP1Mult are recomputed, so the handler sees the new values.
@@ -574,8 +574,8 @@ Partial Public Class D3350
         Dim ITSTCurr As Double
         Dim ITestTotal As Double
 
-        ' A zero VCAPFB is replaced with 1.2, and the field keeps that value afterwards.
-        If VCAPFB = 0 Then VCAPFB = 1.2
+        ' A zero VCAPFB is replaced with its default, and the field keeps that value afterwards.
+        If VCAPFB = 0 Then VCAPFB = VCAPFBdef
 
         ' Both -1 (OPEN) and 0 mean no current through that resistor.
         If REXT <> -1 And REXT <> 0 Then
@@ -623,12 +623,12 @@ Partial Public Class D3350
     End Sub
 
     ''' <summary>
-    ''' Accepts the pair when the divider gain times 1.185 is at least 4.4 and the gain times 1.2 is
-    ''' at most 35. For example, Rup/Rlo = 3 gives 4.74 and 4.8, both inside. On failure the text
+    ''' Accepts the pair when the divider gain times 1.185 is at least VPFIMin (4.4) and the gain
+    ''' times 1.2 is at most VPFIMax (35). For example, Rup/Rlo = 3 gives 4.74 and 4.8, both inside. On failure the text
     ''' reverts to the stored values. CDbl throws on text that is not a number.
     ''' </summary>
-    Private Sub errorcheckresrange1()
-        If (1 + CDbl(RupVPFIval.Text) / CDbl(RloVPFIval.Text)) * 1.185 < 4.4F Or (1 + CDbl(RupVPFIval.Text) / CDbl(RloVPFIval.Text)) * 1.2 > 35 Then
+    Private Sub errorcheckresrangeVPFI()
+        If (1 + CDbl(RupVPFIval.Text) / CDbl(RloVPFIval.Text)) * 1.185 < VPFIMin Or (1 + CDbl(RupVPFIval.Text) / CDbl(RloVPFIval.Text)) * 1.2 > VPFIMax Then
             MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator VPFI", "Warning", MessageBoxButtons.OK)
             RupVPFIval.Text = CStr(RupVPFI)
             RloVPFIval.Text = CStr(RloVPFI)
@@ -636,11 +636,11 @@ Partial Public Class D3350
     End Sub
 
     ''' <summary>
-    ''' Same check for VCAP, using 1.105 for both bounds: the gain times 1.105 must lie between 1.2
-    ''' and 100.
+    ''' Same check for VCAP, using 1.105 for both bounds: the gain times 1.105 must lie between
+    ''' VCAPMin and VCAPMax.
     ''' </summary>
-    Private Sub errorcheckresrange2()
-        If (1 + CDbl(RupVCAPval.Text) / CDbl(RloVCAPval.Text)) * 1.105 < 1.2F Or (1 + CDbl(RupVCAPval.Text) / CDbl(RloVCAPval.Text)) * 1.105 > 100 Then
+    Private Sub errorcheckresrangeVCAP()
+        If (1 + CDbl(RupVCAPval.Text) / CDbl(RloVCAPval.Text)) * 1.105 < VCAPMin Or (1 + CDbl(RupVCAPval.Text) / CDbl(RloVCAPval.Text)) * 1.105 > VCAPMax Then
             MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator VCAP", "Warning", MessageBoxButtons.OK)
             RupVCAPval.Text = CStr(RupVCAP)
             RloVCAPval.Text = CStr(RloVCAP)
@@ -650,7 +650,7 @@ Partial Public Class D3350
     ''' <summary>
     ''' Same check for VOUT: the gain times VOUTFB must lie between VOUTMin and VOUTMax.
     ''' </summary>
-    Private Sub errorcheckresrange3()
+    Private Sub errorcheckresrangeVOUT()
         If (1 + CDbl(RupVOUTval.Text) / CDbl(RloVOUTval.Text)) * VOUTFB < VOUTMin Or (1 + CDbl(RupVOUTval.Text) / CDbl(RloVOUTval.Text)) * VOUTFB > VOUTMax Then
             MessageBox.Show("This combination of resistors is not compatible with the operating range of regulator VOUT", "Warning", MessageBoxButtons.OK)
             RupVOUTval.Text = CStr(RupVOUT)
