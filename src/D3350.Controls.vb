@@ -421,4 +421,20 @@ Partial Public Class D3350
     Friend WithEvents Label186 As System.Windows.Forms.Label
     Public WithEvents CAP1VDBox As System.Windows.Forms.TextBox
 
+#Region "Windows Form Designer generated code "
+    Public WithEvents Label187 As System.Windows.Forms.Label
+    Public WithEvents Label188 As System.Windows.Forms.Label
+    Public WithEvents Label189 As System.Windows.Forms.Label
+    Public WithEvents RupCAP1tol As System.Windows.Forms.TextBox
+    Public WithEvents RloCAP1tol As System.Windows.Forms.TextBox
+    Public WithEvents RloCAP1val As System.Windows.Forms.TextBox
+    Public WithEvents RupCAP1val As System.Windows.Forms.TextBox
+    Public WithEvents Label190 As System.Windows.Forms.Label
+    Public WithEvents Label191 As System.Windows.Forms.Label
+    Public WithEvents Label192 As System.Windows.Forms.Label
+    Public WithEvents Label193 As System.Windows.Forms.Label
+    Private WithEvents SuperTooltip1 As DevComponents.DotNetBar.SuperTooltip
+
+#End Region
+
 End Class

@@ -2,21 +2,7 @@ Imports System.IO
 
 Partial Public Class D3350
     Inherits System.Windows.Forms.Form
-#Region "Windows Form Designer generated code "
-    Public WithEvents Label187 As System.Windows.Forms.Label
-    Public WithEvents Label188 As System.Windows.Forms.Label
-    Public WithEvents Label189 As System.Windows.Forms.Label
-    Public WithEvents RupCAP1tol As System.Windows.Forms.TextBox
-    Public WithEvents RloCAP1tol As System.Windows.Forms.TextBox
-    Public WithEvents RloCAP1val As System.Windows.Forms.TextBox
-    Public WithEvents RupCAP1val As System.Windows.Forms.TextBox
-    Public WithEvents Label190 As System.Windows.Forms.Label
-    Public WithEvents Label191 As System.Windows.Forms.Label
-    Public WithEvents Label192 As System.Windows.Forms.Label
-    Public WithEvents Label193 As System.Windows.Forms.Label
-    Private WithEvents SuperTooltip1 As DevComponents.DotNetBar.SuperTooltip
 
-#End Region
     Public Sub LoadStoredResistorValues(ByVal LoadData As LTC3350PersistentData)
         ' Load resistor values from file
         RupVPFI = LoadData.RupVPFI
