@@ -446,51 +446,9 @@ Partial Public Class D3350
         Dim BinaryFormatterWrite As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
         ' Save Persistent data for program Called after form is closed
         ' This subroutine saves persistent info for the program.
-        ' Get current resistor values 
-
-        WriteData.RupVPFI = RupVPFI
-        WriteData.RloVPFI = RloVPFI
-        WriteData.RupVCAP = RupVCAP
-        WriteData.RloVCAP = RloVCAP
-        WriteData.RupCAP1 = RupCAP1
-        WriteData.RloCAP1 = RloCAP1
-        WriteData.RupVOUT = RupVOUT
-        WriteData.RloVOUT = RloVOUT
-        WriteData.RITST = RITST
-        WriteData.REXT = REXT
-        WriteData.RBal = RBal
-        WriteData.RSNSC = RSNSC
-        WriteData.RSNSI = RSNSI
-        WriteData.RT = RT
-        WriteData.RupVPFItrnc = RupVPFItrnc
-        WriteData.RloVPFItrnc = RloVPFItrnc
-        WriteData.RupVCAPtrnc = RupVCAPtrnc
-        WriteData.RloVCAPtrnc = RloVCAPtrnc
-        WriteData.RupVOUTtrnc = RupVOUTtrnc
-        WriteData.RloVOUTtrnc = RloVOUTtrnc
-
-        ' Get current level values
-        WriteData.CAPScaleSmall = CAPScaleSmall
-        WriteData.VINUV = VINUV
-        WriteData.VINOV = VINOV
-        WriteData.VOUTUV = VOUTUV
-        WriteData.VOUTOV = VOUTOV
-        WriteData.IINOC = IINOC
-        WriteData.VCAPFB = VCAPFB
-        WriteData.VCAPUV = VCAPUV
-        WriteData.VCAPOV = VCAPOV
-        WriteData.ICHRGUC = ICHRGUC
-        WriteData.VSHUNT = VSHUNT
-        WriteData.CAPESRPer = CAPESRPer
-        WriteData.ESRHi = ESRHi
-        WriteData.CAPLo = CAPLo
-        WriteData.CAPUV = CAPUV
-        WriteData.CAPOV = CAPOV
-        WriteData.GPIUV = GPIUV
-        WriteData.GPIOV = GPIOV
-        WriteData.DTempCold = DTempCold
-        WriteData.DTempHot = DTempHot
-
+        ' Get current resistor and level values
+        StoreCurrentResistorValues(WriteData)
+        StoreCurrentSelectLevels(WriteData)
 
         BinaryFormatterWrite.Serialize(FileStreamWrite, WriteData)
         FileStreamWrite.Close()
