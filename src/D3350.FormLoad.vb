@@ -198,22 +198,18 @@ Partial Public Class D3350
             DC590B.FTDIsend("MIX")    ' Enable syncrhonous operation of I2C
             '-----------------------------------------------------------------------------------------
 
+            ' The defaults stand, and are saved on close, when there is no data file or it cannot be read.
+            LoadDefaultResistorValues()
+            LoadDefaultSelectLevels()
             If File.Exists("LTC3350Data.dat") Then 'Read StoredData from file
                 Dim ReadData As New LTC3350PersistentData
-                ' The defaults stand, and are saved on close, when the file cannot be read.
-                LoadDefaultResistorValues()
-                LoadDefaultSelectLevels()
                 Using FileStreamRead As New FileStream("LTC3350Data.dat", FileMode.Open)
                     Dim BinaryFormatterRead As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
                     ReadData = BinaryFormatterRead.Deserialize(FileStreamRead)
                     LoadStoredResistorValues(ReadData)
                     LoadStoredSelectLevels(ReadData)
-                    FileStreamRead.Close()
                 End Using
-            Else 'Set DefaultData and write so it will be available on close
-                LoadDefaultResistorValues()
-                LoadDefaultSelectLevels()
             End If
 
             CheckCAPScale.Checked = CAPScaleSmall
